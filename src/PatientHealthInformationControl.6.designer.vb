@@ -1,0 +1,4 @@
+Partial Class PatientHealthInformationControl
+    Inherits System.Windows.Forms.UserControl
+
+End Class
