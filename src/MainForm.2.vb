@@ -61,7 +61,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' GetTempPath already ends with a separator, so the folder constant is appended directly.
     ''' </summary>
-    Private sTmpPath As String = Path.GetTempPath + Constants.C_LIFEPRINTS_DIR
+    Private sTmpPath As String = Path.GetTempPath + Constants.C_GALROVIO_DIR
     ''' <summary>
     ''' Field initializers run in declaration order, so this must stay below sTmpPath or it would be
     ''' built from Nothing and give only the EFT folder name.

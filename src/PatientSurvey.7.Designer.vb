@@ -668,7 +668,7 @@ Partial Public Class PatientSurvey
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddPatient_HealthRow(ByVal row As Patient_HealthRow)
+        Public Overloads Sub AddPatient_HealthRow(ByVal row As Patient_HealthRow)
             Me.Rows.Add(row)
         End Sub
         

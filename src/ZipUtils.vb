@@ -16,7 +16,7 @@ Public Class ZipUtils
     Private Shared Sub ZipFile(ByVal ZipFileNameToCreate As String, ByVal ParamArray FilesToZip As String())
         Dim FilenameToZip As String
         Dim Index As Short
-        Dim Crc As New ICSharpCode.SharpZipLib.Checksums.Crc32()
+        Dim Crc As New ICSharpCode.SharpZipLib.Checksum.Crc32()
         Dim OutPut As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.Create(ZipFileNameToCreate))
         OutPut.SetLevel(6)   '0-9, 9 being highest compression level
 

@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, then runs the tests under Mono with a virtual display.
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+dotnet build tests/BriviRio.Tests/BriviRio.Tests.vbproj -c Debug -nologo -v q
+RUNNER="$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" tests/BriviRio.Tests/bin/Debug/net48/BriviRio.Tests.dll -noshadow -parallel none
