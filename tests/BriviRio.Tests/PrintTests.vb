@@ -1,0 +1,80 @@
+Imports System.Drawing
+
+Public Class PrintTests
+
+    ' The default instance, the one WebUtils reads.
+    Private Shared ReadOnly Property F As MainForm
+        Get
+            Return Global.BriviRio.My.MyProject.Forms.MainForm
+        End Get
+    End Property
+
+    Private Shared Function Page(ByVal sOption As String) As String
+        Directory.CreateDirectory(F.getTmpPath)
+        Return File.ReadAllText(F.CreatePrintout(sOption))
+    End Function
+
+    ' A filled record with a face photo and ten fingerprints.
+    Private Shared Sub FillRecord()
+        F.FirstName.Text = "ALICE"
+        F.PictureBox2.BackgroundImage = New Bitmap(30, 40)
+        F.image1Set = True
+        For Each finger As PictureBox In {F.RightThumb, F.RightIndex, F.RightMiddle, F.RightRing, F.RightLittle, F.LeftThumb, F.LeftIndex, F.LeftMiddle, F.LeftRing, F.LeftLittle}
+            finger.BackgroundImage = New Bitmap(20, 20)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EveryHtmlPrintoutFillsAllItsTokensFromTheRecord()
+        FillRecord()
+        For Each sOption As String In {C_PRINT_CARDS, C_PRINT_SCHOOL, C_PRINT_NANNY, C_PRINT_FLYER, C_PRINT_MEDICAL}
+            Dim html As String = Page(sOption)
+            Assert.Contains("ALICE", html)
+            Assert.DoesNotContain("###", html)
+            If sOption <> C_PRINT_MEDICAL Then Assert.Contains("<img src= 'image", html)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FlyerCarriesItsTitleSubtitleAndText()
+        FillRecord()
+        F.FlyerTitle = "MISSING CHILD"
+        F.FlyerSubtitle = "Since Monday"
+        F.FlyerText = "Last seen at the park"
+        Dim html As String = Page(C_PRINT_FLYER)
+        Assert.Contains("<h1>MISSING CHILD</h1>", html)
+        Assert.Contains("<h2>Since Monday</h2>", html)
+        Assert.Contains("<p>Last seen at the park</p>", html)
+    End Sub
+
+    <Fact>
+    Public Sub CardsLinkTheMedicalPageOnlyWhenTheRecordHasMedicalInformation()
+        FillRecord()
+        File.Delete(F.MedicalInformationXMLFilename)
+        Assert.Contains("MEDICAL INFORMATION NOT AVAILABLE", Page(C_PRINT_CARDS))
+        File.WriteAllText(F.MedicalInformationXMLFilename, "<PatientSurvey />")
+        Assert.Contains("<a href='./" + Path.GetFileName(F.MedicalInformationHTMLFilename) + "'>", Page(C_PRINT_CARDS))
+        File.Delete(F.MedicalInformationXMLFilename)
+    End Sub
+
+    <Fact>
+    Public Sub DocumentsPageTablesEachDocumentAndTheEmptyVideoList()
+        F.DocumentsTabFileList.Items.Clear()
+        F.DocumentsTabFileList.Items.Add(New ListViewItem({"report.pdf", "12 KB", "PDF", "Report Card", "01/02/2026"}))
+        F.VideosTabFileList.Items.Clear()
+        F.VideosTabFileList.Items.Add("No Videos Found")
+        Dim html As String = Page(C_PRINT_DOCS)
+        Assert.Contains("<td>report.pdf</td><td>12 KB</td><td>PDF</td><td>01/02/2026</td><td>Report Card</td>", html)
+        Assert.Contains("<td colspan='6'>No Videos Found</td>", html)
+        Assert.DoesNotContain("###", html)
+    End Sub
+
+    <Fact>
+    Public Sub AuthorizationPdfNamesTheParticipation()
+        F.FlyerTitle = "SOCCERCAMP"
+        Directory.CreateDirectory(F.getTmpPath)
+        Dim pdf As New iTextSharp.text.pdf.PdfReader(F.CreatePrintout(C_PRINT_MPDF))
+        Assert.Contains("SOCCERCAMP", System.Text.Encoding.ASCII.GetString(pdf.GetPageContent(1)))
+    End Sub
+
+End Class
