@@ -13,6 +13,9 @@ Public Module Activation
     End Function
     Public Sub RemoveLifePrintsRegistryKeys()
     End Sub
+    Public Function ActivateWithCode(ByVal code As String) As Boolean
+        Return False
+    End Function
 End Module
 Partial Public Class MainForm
     Public Sub ShowWelcomeScreen()
