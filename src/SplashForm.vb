@@ -4,4 +4,12 @@
 ''' </summary>
 Public Class SplashForm
 
+    ''' <summary>
+    ''' Startup calls Refresh and then sleeps without pumping messages. Under Mono the window only
+    ''' reaches the screen from the message queue, so the pending messages are handled here.
+    ''' </summary>
+    Public Overrides Sub Refresh()
+        MyBase.Refresh()
+        Application.DoEvents()
+    End Sub
 End Class
