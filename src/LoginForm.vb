@@ -37,6 +37,8 @@ Public Class LoginForm
 
             End If
             txtPassword.Text = String.Empty
+            ' Enter (AcceptButton) moves the focus to btnOK; the next try is typed in the box again.
+            txtPassword.Focus()
 
         End If
     End Sub
@@ -47,13 +49,6 @@ Public Class LoginForm
 
 
     Private Sub LoginForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtPassword.Focus()
-    End Sub
-
-    ''' <summary>
-    ''' Keeps focus in the password box; Enter still reaches btnOK through AcceptButton.
-    ''' </summary>
-    Private Sub btnOK_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.GotFocus
         txtPassword.Focus()
     End Sub
 

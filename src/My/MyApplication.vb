@@ -14,6 +14,9 @@ Partial Friend Class MyApplication
         If Not Activation.LifePrintsRegistryKeysExist() Then
             Activation.CreateLifePrintsRegistryKeys()
         End If
+        ' The per-user folder where ConfigUtils keeps its copy of the config (the login reads the
+        ' password there); ConfigUtils does not create it.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\GalroVio")
 
         '*************************************************************
         'Check Activation Status in the Operating System registry
