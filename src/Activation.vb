@@ -10,7 +10,7 @@ Public Module Activation
     Private Const C_INSTALL_DATE As String = "InstallDate"
     Private Const C_ACTIVATION_CODE As String = "ActivationCode"
     Private Const C_DATE_FORMAT As String = "yyyy-MM-dd"
-    Public Const C_DEMO_DAYS As Integer = 30
+    Private Const C_DEMO_DAYS As Integer = 30
 
     Public Function LifePrintsRegistryKeysExist() As Boolean
         Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(C_REGISTRY_KEY)
