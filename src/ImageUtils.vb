@@ -12,7 +12,7 @@ Public Class ImageUtils
     ''' record's size fields come from the source, so the pixel size is kept.
     ''' </summary>
     Public Shared Sub AutoScaleImage(ByVal sourceFile As String, ByVal targetFile As String)
-        Using source As Image = Image.FromFile(sourceFile)
+        Using stream As New FileStream(sourceFile, FileMode.Open, FileAccess.Read), source As Image = Image.FromStream(stream)
             SaveJpeg(source, source.Width, source.Height, targetFile)
         End Using
     End Sub
@@ -32,7 +32,14 @@ Public Class ImageUtils
                 g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
                 g.DrawImage(image, 0, 0, width, height)
             End Using
-            bmp.Save(file, ImageFormat.Jpeg)
+            WriteJpeg(bmp, file)
+        End Using
+    End Sub
+
+    ' Through a FileStream, so a path written with backslashes resolves as the File class resolves it.
+    Private Shared Sub WriteJpeg(ByVal image As Image, ByVal file As String)
+        Using stream As New FileStream(file, FileMode.Create)
+            image.Save(stream, ImageFormat.Jpeg)
         End Using
     End Sub
 
@@ -57,7 +64,7 @@ Public Class ImageUtils
     Public Shared Sub FingerAddedDragEvent(ByVal image As Image, ByRef file As String, ByVal finger As String)
         If image Is Nothing Then Return
         file = TempImageFile(finger)
-        image.Save(file, ImageFormat.Jpeg)
+        WriteJpeg(image, file)
         With MainForm
             Select Case finger
                 Case Constants.C_RTHUMB : .fpImage_RThumbSet = True
@@ -83,7 +90,7 @@ Public Class ImageUtils
         addButton.Text = Constants.C_CHANGE
         removeButton.Enabled = True
         Dim file As String = TempImageFile(slot)
-        image.Save(file, ImageFormat.Jpeg)
+        WriteJpeg(image, file)
         SetSlot(slot, True, file)
     End Sub
 
@@ -108,9 +115,9 @@ Public Class ImageUtils
     End Sub
 
     ' A new file name in the program's temp folder for each copy, so a copy still shown or read is
-    ' never overwritten.
+    ' never overwritten. Separators are made native, as FileUtils opens the file with New Bitmap.
     Private Shared Function TempImageFile(ByVal name As String) As String
-        Dim dir As String = MainForm.getTmpPath()
+        Dim dir As String = MainForm.getTmpPath().Replace("\"c, Path.DirectorySeparatorChar)
         Directory.CreateDirectory(dir)
         Return Path.Combine(dir, name & "_" & Now.Ticks.ToString() & Constants.C_JPG)
     End Function
