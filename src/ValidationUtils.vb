@@ -114,9 +114,7 @@ Public Module ValidationUtils
 
     Friend Function IsImagePresent(ByVal image As Image) As Boolean
         If image Is Nothing Then Return False
-        Using frame As Bitmap = My.Resources.photo_box
-            Return Not ImageUtils.SamePixels(image, frame)
-        End Using
+        Return Not ImageUtils.SamePixels(image, My.Resources.photo_box)
     End Function
 
 End Module

@@ -44,6 +44,7 @@ Public Class DescriptionTests
                  .DentalBracesComboBox.Text, .FeetComboBox.Text, .InchesComboBox.Text, .WeightComboBox.Text})
             Assert.Equal("mole on left cheek" & vbCrLf & "scar on right knee", .DistinguishingMarksBox.Text)
         End With
+        description.ClearGui()
     End Sub
 
 End Class

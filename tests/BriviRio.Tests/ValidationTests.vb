@@ -75,6 +75,12 @@ Public Class ValidationTests
         End With
         Assert.True(New ChildInfoIdentity().Validate())
         Assert.True(New ChildInfoPhoto().Validate())
+        With BriviRio.My.MyProject.Forms.MainForm
+            For Each box As Control In New Control() {.FirstName, .LastName, .HomePhone, .dateOfBirth, .newEmail, .newWebsite}
+                box.Text = String.Empty
+            Next
+            .PictureBox2.BackgroundImage = BriviRio.My.Resources.Resources.photo_box
+        End With
     End Sub
 
 End Class
