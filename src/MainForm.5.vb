@@ -36,7 +36,7 @@ Partial Public Class MainForm
 
 #Region "Tab Control Events"
 
-    Private Sub DocumentsTabUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocumentsTabUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentsTabUpload.Click
 
         OpenFileDialog1.InitialDirectory = initialDirDocuments
 
@@ -102,7 +102,7 @@ Partial Public Class MainForm
     ''' Clicking the sorted column again toggles the order. Clicking another column starts
     ''' ascending.
     ''' </summary>
-    Private Sub VideosTabFileList_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs)
+    Private Sub VideosTabFileList_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs) Handles VideosTabFileList.ColumnClick
 
         Dim clickedCol As ColumnHeader = VideosTabFileList.Columns(e.Column)
         Dim newSortOrder As System.Windows.Forms.SortOrder
@@ -136,7 +136,7 @@ Partial Public Class MainForm
         VideosTabFileList.Sort()
     End Sub
 
-    Private Sub VideosTabFileList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VideosTabFileList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles VideosTabFileList.DoubleClick
 
         Dim sic As ListView.SelectedListViewItemCollection = VideosTabFileList.SelectedItems
 
@@ -162,7 +162,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideosTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideosTabDeleteFile.Click
 
         Dim sic As ListView.SelectedListViewItemCollection
         Dim filename As String
@@ -197,7 +197,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocumentsTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentsTabDeleteFile.Click
 
         Dim sic As ListView.SelectedListViewItemCollection
         Dim category As String
@@ -236,7 +236,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabFileList_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub VideosTabFileList_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles VideosTabFileList.DragEnter
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -244,7 +244,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabFileList_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DocumentsTabFileList_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DocumentsTabFileList.DragEnter
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -252,7 +252,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DocumentsTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DocumentsTabFileList.DragDrop
         Try
             ' Only the first dropped file is taken, and the rest are ignored. Data that is not a
             ' file list throws into the outer catch.
@@ -300,7 +300,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub VideosTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles VideosTabFileList.DragDrop
         Try
             Dim fileNameAndPath As String = CType(e.Data.GetData(DataFormats.FileDrop), Array).GetValue(0).ToString()
 
@@ -330,7 +330,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconsToolStripMenuItem.Click, btnIconView.Click, btnIconView2.Click
 
         DetailsToolStripMenuItem.Checked = False
         IconsToolStripMenuItem.Checked = True
@@ -353,7 +353,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailsToolStripMenuItem.Click, btnDetailsView.Click, btnDetailsView2.Click
 
         IconsToolStripMenuItem.Checked = False
         DetailsToolStripMenuItem.Checked = True
@@ -381,7 +381,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Any exception here, including from the dialog, is dropped, and the list is not refreshed.
     ''' </summary>
-    Private Sub ChangeDocumentCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChangeDocumentCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeDocumentCategoryToolStripMenuItem.Click
 
         Try
             If DocumentsTabFileList.SelectedItems.Count > 0 Then
@@ -478,7 +478,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RepordCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RepordCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepordCardToolStripMenuItem.Click
 
         ' These strings double as group keys and folder names under documents, so their spelling
         ' must match both.
@@ -486,49 +486,49 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub AwardCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AwardCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AwardCertificateToolStripMenuItem.Click
 
         ChangeCat("Award")
 
     End Sub
 
-    Private Sub DiplomaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DiplomaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiplomaToolStripMenuItem.Click
 
         ChangeCat("Diploma")
 
     End Sub
 
-    Private Sub DeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeedToolStripMenuItem.Click
 
         ChangeCat("Deed")
 
     End Sub
 
-    Private Sub WillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WillToolStripMenuItem.Click
 
         ChangeCat("Will")
 
     End Sub
 
-    Private Sub TitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleToolStripMenuItem.Click
 
         ChangeCat("Title")
 
     End Sub
 
-    Private Sub OfficeVisitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OfficeVisitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OfficeVisitToolStripMenuItem.Click
 
         ChangeCat("Office Visit")
 
     End Sub
 
-    Private Sub OtherMedicalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OtherMedicalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherMedicalToolStripMenuItem.Click
 
         ChangeCat("Other Medical")
 
     End Sub
 
-    Private Sub InsuranceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsuranceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsuranceToolStripMenuItem.Click
 
         ChangeCat("Insurance")
 

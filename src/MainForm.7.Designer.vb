@@ -11,7 +11,7 @@ Partial Class MainForm
         ColumnHeader4.DisplayIndex = 3
         ColumnHeader4.Text = "Date"
         ColumnHeader4.Width = 101
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RepordCardToolStripMenuItem, Me.AwardCertificateToolStripMenuItem, Me.DiplomaToolStripMenuItem, Me.DeedToolStripMenuItem, Me.WillToolStripMenuItem, Me.TitleToolStripMenuItem, Me.OfficeVisitToolStripMenuItem, Me.OtherMedicalToolStripMenuItem, Me.InsuranceToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RepordCardToolStripMenuItem, Me.AwardCertificateToolStripMenuItem, Me.DiplomaToolStripMenuItem, Me.DeedToolStripMenuItem, Me.WillToolStripMenuItem, Me.TitleToolStripMenuItem, Me.OfficeVisitToolStripMenuItem, Me.OtherMedicalToolStripMenuItem, Me.InsuranceToolStripMenuItem, Me.ChangeDocumentCategoryToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(152, 202)
         '

@@ -66,7 +66,13 @@ Public Class ListViewComparer
         Return 0
     End Function
 End Class
+<Runtime.InteropServices.StructLayout(Runtime.InteropServices.LayoutKind.Sequential, CharSet:=Runtime.InteropServices.CharSet.Auto)>
 Public Structure SHFILEINFO
+    Public hIcon As IntPtr
+    Public iIcon As Integer
+    Public dwAttributes As Integer
+    <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=260)> Public szDisplayName As String
+    <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=80)> Public szTypeName As String
 End Structure
 Public Class ChildInfoDescription
     Public Shared Function Validate() As Boolean
