@@ -43,6 +43,8 @@ Public Class AlertTests
         entries.Sort(StringComparer.Ordinal)
         Assert.Equal({"Type10_03.jpg", "child.eft", "child.xml"}, entries.ToArray())
         Assert.Equal(File.ReadAllBytes(tmp & "ChildInfo[1].zip"), File.ReadAllBytes(Path.Combine(desktop, "ChildInfo[1].zip")))
+        File.Delete(Path.Combine(desktop, "ChildInfo.zip"))
+        File.Delete(Path.Combine(desktop, "ChildInfo[1].zip"))
     End Sub
 
     <Fact>
