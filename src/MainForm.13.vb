@@ -51,11 +51,14 @@ Partial Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' The code the program was activated with, which the alert service and the steps page identify the
-    ''' user by. Only reached once activated (never in the trial).
+    ''' The code the program was activated with, by which the alert service and the steps page know the
+    ''' user: Activation keeps the code the licence server accepted under HKEY_CURRENT_USER\Software\GalroVio.
+    ''' Only reached once activated (never in the trial).
     ''' </summary>
     Private Function AlertActivationCode() As String
-        Return ConfigUtils.ReadSetting("ActivationCode")
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\GalroVio")
+            Return CStr(key.GetValue("ActivationCode"))
+        End Using
     End Function
 
 End Class
