@@ -45,6 +45,7 @@ Public Class AlertTests
         Assert.Equal(File.ReadAllBytes(tmp & "ChildInfo[1].zip"), File.ReadAllBytes(Path.Combine(desktop, "ChildInfo[1].zip")))
         File.Delete(Path.Combine(desktop, "ChildInfo.zip"))
         File.Delete(Path.Combine(desktop, "ChildInfo[1].zip"))
+        Main.StatusStrip2.Items(0).Text = String.Empty
     End Sub
 
     <Fact>
@@ -83,6 +84,7 @@ Public Class AlertTests
         Using icon As New FileStream(Path.Combine(images, "galrovio.ico"), FileMode.Create)
             System.Drawing.SystemIcons.Application.Save(icon)
         End Using
+        Dim imageDir As String = Main.sTmpImageDir
         Main.sTmpImageDir = images
         Dim shown As New List(Of String)
         ' The refusal is shown in message boxes: read and close each one.
@@ -98,6 +100,7 @@ Public Class AlertTests
         closer.Start()
         ZipUtils.CreateSelfExtractingZip(Path.Combine(images, "out.exe"), Path.Combine(images, "galrovio.ico"))
         closer.Stop()
+        Main.sTmpImageDir = imageDir
         Assert.Contains(shown, Function(text) text IsNot Nothing AndAlso text.Contains("LicenseException"))
         Assert.False(File.Exists(Path.Combine(images, "out.exe")))
     End Sub
