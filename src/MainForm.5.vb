@@ -585,7 +585,7 @@ Partial Public Class MainForm
 
     Private Sub RightMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
         ImageUtils.ShowDraggedPicture(RightMiddle, sender, e)
-        ImageUtils.FingerAddedDragEvent(RightMiddle.BackgroundImage, fpImage_RMiddleFile, C_RINDEX)
+        ImageUtils.FingerAddedDragEvent(RightMiddle.BackgroundImage, fpImage_RMiddleFile, C_RMIDDLE)
 
         If RightMiddle.BackgroundImage IsNot Nothing Then
             fpImage_RMiddlePSet = True
