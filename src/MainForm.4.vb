@@ -68,7 +68,7 @@ Partial Public Class MainForm
     'SaveFile_Click
     '---------------
     'Event handler.  Validates data and either calls SaveFileAs_click to save the data or writes it directly to the file.
-    Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SaveToolStripButton.Click, SaveButton_new.Click, SaveButton.Click
+    Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SaveToolStripButton.Click, SaveButton_new.Click, SaveButton.Click, ToolStripMenuItem3.Click
         Dim stat As Integer = 0
         If Not isEftFileOpen Then
             MessageBox.Show("Nothing to Save.", "Information")
@@ -172,6 +172,8 @@ Partial Public Class MainForm
 
                 ' The open dialog in OpenFile_Click later starts in this directory.
                 EFTSaveDir = Directory.GetCurrentDirectory()
+                ' The saved file is now the open record, so Save and the medical XML go with it.
+                sOpenedFile = SaveFileDialog1.FileName
                 StatusStrip2.Items(0).Text = SaveFileDialog1.FileName   'Code to Display the FileName on the StatusStrip
 
                 If Not (childMedicalInformation Is Nothing) Then
@@ -198,7 +200,7 @@ Partial Public Class MainForm
     '--------------
     'Event Handler.  Allows the used to save the current EFT if any then asks the user which file to open. Calls OpenEFTFile which
     'serves as the main logic for this action.
-    Private Sub OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, ToolStripButton2.Click, Button4.Click, Button4_new.Click
+    Private Sub OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, ToolStripButton2.Click, Button4.Click, Button4_new.Click, ToolStripMenuItem2.Click
         ' The prompt appears only when a file is open and has not been saved since its last
         ' change. Both Yes and No then close the current record; Cancel keeps it.
         If (IsEftFileOpen = True And Not IsEFTRecentlySaved) Then

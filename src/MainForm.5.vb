@@ -401,20 +401,20 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Tab Navigation Events"
-    Private Sub MedicalNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MedicalNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalNextButton.Click
         TabControl1.SelectedIndex = 6
     End Sub
 
-    Private Sub VideoTabNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideoTabNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoTabNextButton.Click
         TabControl1.SelectedIndex = 7
     End Sub
 
-    Private Sub VideoTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideoTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoTabPrevButton.Click
         TabControl1.SelectedIndex = 5
         WhiteWizardBar6.Focus()
     End Sub
 
-    Private Sub DocsTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocsTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocsTabPrevButton.Click
         TabControl1.SelectedIndex = 6
     End Sub
 
@@ -540,15 +540,15 @@ Partial Public Class MainForm
     ''' <summary>
     ''' New_Click reads NewStartOption, so it must be set before the call.
     ''' </summary>
-    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         NewStartOption = 0
         Call New_Click(sender, e)
     End Sub
-    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
         NewStartOption = 5
         Call New_Click(sender, e)
     End Sub
-    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
         NewStartOption = 7
         Call New_Click(sender, e)
     End Sub
@@ -560,7 +560,7 @@ Partial Public Class MainForm
     ''' ShowDraggedPicture must run first so BackgroundImage holds the dropped image when
     ''' FingerAddedDragEvent reads it.
     ''' </summary>
-    Private Sub RightThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightThumb.DragDrop
 
         ImageUtils.ShowDraggedPicture(RightThumb, sender, e)
         ImageUtils.FingerAddedDragEvent(RightThumb.BackgroundImage, fpImage_RThumbFile, C_RTHUMB)
@@ -572,7 +572,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightIndex.DragDrop
 
         ImageUtils.ShowDraggedPicture(RightIndex, sender, e)
         ImageUtils.FingerAddedDragEvent(RightIndex.BackgroundImage, fpImage_RIndexFile, C_RINDEX)
@@ -583,7 +583,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightMiddle.DragDrop
         ImageUtils.ShowDraggedPicture(RightMiddle, sender, e)
         ImageUtils.FingerAddedDragEvent(RightMiddle.BackgroundImage, fpImage_RMiddleFile, C_RMIDDLE)
 
@@ -593,7 +593,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightRing.DragDrop
         ImageUtils.ShowDraggedPicture(RightRing, sender, e)
         ImageUtils.FingerAddedDragEvent(RightRing.BackgroundImage, fpImage_RRingFile, C_RRING)
 
@@ -602,7 +602,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub RightLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightLittle.DragDrop
         ImageUtils.ShowDraggedPicture(RightLittle, sender, e)
         ImageUtils.FingerAddedDragEvent(RightLittle.BackgroundImage, fpImage_RLittleFile, C_RLITTLE)
 
@@ -611,7 +611,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftThumb.DragDrop
         ImageUtils.ShowDraggedPicture(LeftThumb, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftThumb.BackgroundImage, fpImage_LThumbFile, C_LTHUMB)
 
@@ -620,7 +620,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftIndex.DragDrop
         ImageUtils.ShowDraggedPicture(LeftIndex, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftIndex.BackgroundImage, fpImage_LIndexFile, C_LINDEX)
 
@@ -629,7 +629,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftMiddle.DragDrop
         ImageUtils.ShowDraggedPicture(LeftMiddle, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftMiddle.BackgroundImage, fpImage_LMiddleFile, C_LMIDDLE)
 
@@ -638,7 +638,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftRing.DragDrop
         ImageUtils.ShowDraggedPicture(LeftRing, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftRing.BackgroundImage, fpImage_LRingFile, C_LRING)
 
@@ -647,7 +647,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftLittle.DragDrop
         ImageUtils.ShowDraggedPicture(LeftLittle, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftLittle.BackgroundImage, fpImage_LLittleFile, C_LLITTLE)
 

@@ -8,6 +8,24 @@ Partial Class MainForm
     Private Sub InitializeComponentPart9()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         '
+        'LoadPhotoIdleTimer
+        '
+        Me.LoadPhotoIdleTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.LoadPhotoIdleTimer.Interval = 60000
+        '
+        'Fingerprint boxes take dropped image files
+        '
+        Me.RightThumb.AllowDrop = True
+        Me.RightIndex.AllowDrop = True
+        Me.RightMiddle.AllowDrop = True
+        Me.RightRing.AllowDrop = True
+        Me.RightLittle.AllowDrop = True
+        Me.LeftThumb.AllowDrop = True
+        Me.LeftIndex.AllowDrop = True
+        Me.LeftMiddle.AllowDrop = True
+        Me.LeftRing.AllowDrop = True
+        Me.LeftLittle.AllowDrop = True
+        '
         'TextBox85
         '
         Me.TextBox85.Location = New System.Drawing.Point(135, 124)

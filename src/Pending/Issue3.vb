@@ -74,4 +74,8 @@ Public Class ChildInfoDescription
     End Function
     Public Shared Sub SaveData()
     End Sub
+    Public Sub LoadGui()
+    End Sub
+    Public Sub ClearGui()
+    End Sub
 End Class
