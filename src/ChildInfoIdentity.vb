@@ -258,57 +258,57 @@ Public Class ChildInfoIdentity
             .MiddleInitial.Text = middleInitial
             .LastName.Text = lastName
             .NickName.Text = nickName
-            .dateOfBirth.Text = dateOfBirth
-            .HomePhone.Text = homePhone
+            .dateOfBirth.Text = If(dateOfBirth, String.Empty)
+            .HomePhone.Text = If(homePhone, String.Empty)
             .Address1.Text = address1
             .Address2.Text = address2
             .City.Text = city
             .State.Text = state
-            .Zip.Text = zip
+            .Zip.Text = If(zip, String.Empty)
 
             .ParentsName1.Text = parentsName1
             .ParentsName2.Text = parentsName2
-            .ParentsPhone.Text = parentsPhone
+            .ParentsPhone.Text = If(parentsPhone, String.Empty)
             .ParentsAddress1.Text = parentsAddress1
             .ParentsAddress2.Text = parentsAddress2
             .ParentsCity.Text = parentsCity
             .ParentsState.Text = parentsState
-            .ParentsZip.Text = parentsZip
+            .ParentsZip.Text = If(parentsZip, String.Empty)
 
             .newEmail.Text = _newEmail
-            .newMobilePhone.Text = _newMobilePhone
+            .newMobilePhone.Text = If(_newMobilePhone, String.Empty)
             .newSchoolEmail.Text = _newSchoolEmail
             .newSchoolName.Text = _newSchoolName
-            .newSchoolPhone.Text = _newSchoolPhone
+            .newSchoolPhone.Text = If(_newSchoolPhone, String.Empty)
             .newWebsite.Text = _newWebsite
 
             .newParentEmailAlt.Text = _newParentEmailAlt
             .newParentEmailWork.Text = _newParentEmailWork
             .newParentEmailHome.Text = _newParentEmailHome
-            .newParentHomePhone1.Text = _newParentHomePhone1
-            .newParentHomePhone2.Text = _newParentHomePhone2
-            .newParentMobilePhone1.Text = _newParentMobilePhone1
-            .newParentMobilePhone2.Text = _newParentMobilePhone2
-            .newParentWorkPhone1.Text = _newParentWorkPhone1
-            .newParentWorkPhone2.Text = _newParentWorkPhone2
+            .newParentHomePhone1.Text = If(_newParentHomePhone1, String.Empty)
+            .newParentHomePhone2.Text = If(_newParentHomePhone2, String.Empty)
+            .newParentMobilePhone1.Text = If(_newParentMobilePhone1, String.Empty)
+            .newParentMobilePhone2.Text = If(_newParentMobilePhone2, String.Empty)
+            .newParentWorkPhone1.Text = If(_newParentWorkPhone1, String.Empty)
+            .newParentWorkPhone2.Text = If(_newParentWorkPhone2, String.Empty)
 
             .Parents2Name1.Text = _parents2Name1
             .Parents2Name2.Text = _parents2Name2
-            .Parents2Phone.Text = _parents2Phone
+            .Parents2Phone.Text = If(_parents2Phone, String.Empty)
             .Parents2Address1.Text = _parents2Address1
             .Parents2Address2.Text = _parents2Address2
             .Parents2City.Text = _parents2City
             .Parents2State.Text = _parents2State
-            .Parents2Zip.Text = _parents2Zip
+            .Parents2Zip.Text = If(_parents2Zip, String.Empty)
             .newParent2EmailAlt.Text = _newParent2EmailAlt
             .newParent2EmailWork.Text = _newParent2EmailWork
             .newParent2EmailHome.Text = _newParent2EmailHome
-            .newParent2HomePhone1.Text = _newParent2HomePhone1
-            .newParent2HomePhone2.Text = _newParent2HomePhone2
-            .newParent2MobilePhone1.Text = _newParent2MobilePhone1
-            .newParent2MobilePhone2.Text = _newParent2MobilePhone2
-            .newParent2WorkPhone1.Text = _newParent2WorkPhone1
-            .newParent2WorkPhone2.Text = _newParent2WorkPhone2
+            .newParent2HomePhone1.Text = If(_newParent2HomePhone1, String.Empty)
+            .newParent2HomePhone2.Text = If(_newParent2HomePhone2, String.Empty)
+            .newParent2MobilePhone1.Text = If(_newParent2MobilePhone1, String.Empty)
+            .newParent2MobilePhone2.Text = If(_newParent2MobilePhone2, String.Empty)
+            .newParent2WorkPhone1.Text = If(_newParent2WorkPhone1, String.Empty)
+            .newParent2WorkPhone2.Text = If(_newParent2WorkPhone2, String.Empty)
 
 
         End With
@@ -328,56 +328,56 @@ Public Class ChildInfoIdentity
             .MiddleInitial.Text = Nothing
             .LastName.Text = Nothing
             .NickName.Text = Nothing
-            .dateOfBirth.Text = Nothing
-            .HomePhone.Text = Nothing
+            .dateOfBirth.Text = String.Empty
+            .HomePhone.Text = String.Empty
             .Address1.Text = Nothing
             .Address2.Text = Nothing
             .City.Text = Nothing
             .State.Text = Nothing
-            .Zip.Text = Nothing
+            .Zip.Text = String.Empty
 
             .ParentsName1.Text = Nothing
             .ParentsName2.Text = Nothing
-            .ParentsPhone.Text = Nothing
+            .ParentsPhone.Text = String.Empty
             .ParentsAddress1.Text = Nothing
             .ParentsAddress2.Text = Nothing
             .ParentsCity.Text = Nothing
             .ParentsState.Text = Nothing
-            .ParentsZip.Text = Nothing
+            .ParentsZip.Text = String.Empty
             .newEmail.Text = Nothing
-            .newMobilePhone.Text = Nothing
+            .newMobilePhone.Text = String.Empty
             .newSchoolEmail.Text = Nothing
             .newSchoolName.Text = Nothing
-            .newSchoolPhone.Text = Nothing
+            .newSchoolPhone.Text = String.Empty
             .newWebsite.Text = Nothing
 
             .newParentEmailAlt.Text = Nothing
             .newParentEmailWork.Text = Nothing
             .newParentEmailHome.Text = Nothing
-            .newParentHomePhone1.Text = Nothing
-            .newParentHomePhone2.Text = Nothing
-            .newParentMobilePhone1.Text = Nothing
-            .newParentMobilePhone2.Text = Nothing
-            .newParentWorkPhone1.Text = Nothing
-            .newParentWorkPhone2.Text = Nothing
+            .newParentHomePhone1.Text = String.Empty
+            .newParentHomePhone2.Text = String.Empty
+            .newParentMobilePhone1.Text = String.Empty
+            .newParentMobilePhone2.Text = String.Empty
+            .newParentWorkPhone1.Text = String.Empty
+            .newParentWorkPhone2.Text = String.Empty
 
             .Parents2Name1.Text = Nothing
             .Parents2Name2.Text = Nothing
-            .Parents2Phone.Text = Nothing
+            .Parents2Phone.Text = String.Empty
             .Parents2Address1.Text = Nothing
             .Parents2Address2.Text = Nothing
             .Parents2City.Text = Nothing
             .Parents2State.Text = Nothing
-            .Parents2Zip.Text = Nothing
+            .Parents2Zip.Text = String.Empty
             .newParent2EmailAlt.Text = Nothing
             .newParent2EmailWork.Text = Nothing
             .newParent2EmailHome.Text = Nothing
-            .newParent2HomePhone1.Text = Nothing
-            .newParent2HomePhone2.Text = Nothing
-            .newParent2MobilePhone1.Text = Nothing
-            .newParent2MobilePhone2.Text = Nothing
-            .newParent2WorkPhone1.Text = Nothing
-            .newParent2WorkPhone2.Text = Nothing
+            .newParent2HomePhone1.Text = String.Empty
+            .newParent2HomePhone2.Text = String.Empty
+            .newParent2MobilePhone1.Text = String.Empty
+            .newParent2MobilePhone2.Text = String.Empty
+            .newParent2WorkPhone1.Text = String.Empty
+            .newParent2WorkPhone2.Text = String.Empty
 
 
         End With

@@ -823,30 +823,30 @@ MainForm.MothersName30.Text}
             .State31.Text = state31
             .State32.Text = state32
             .State33.Text = state33
-            .Zip31.Text = zip31
-            .Zip32.Text = zip32
-            .Zip33.Text = zip33
-            .HomePhoneFriend31.Text = homePhoneFriend31
-            .HomePhoneFriend32.Text = homePhoneFriend32
-            .HomePhoneFriend33.Text = homePhoneFriend33
-            .MobilePhoneFriend31.Text = mobilePhoneFriend31
-            .MobilePhoneFriend32.Text = mobilePhoneFriend32
-            .MobilePhoneFriend33.Text = mobilePhoneFriend33
-            .HomePhoneParent31.Text = homePhoneParent31
-            .HomePhoneParent32.Text = homePhoneParent32
-            .HomePhoneParent33.Text = homePhoneParent33
-            .MobilePhoneParent31.Text = mobilePhoneParent31
-            .MobilePhoneParent32.Text = mobilePhoneParent32
-            .MobilePhoneParent33.Text = mobilePhoneParent33
+            .Zip31.Text = If(zip31, String.Empty)
+            .Zip32.Text = If(zip32, String.Empty)
+            .Zip33.Text = If(zip33, String.Empty)
+            .HomePhoneFriend31.Text = If(homePhoneFriend31, String.Empty)
+            .HomePhoneFriend32.Text = If(homePhoneFriend32, String.Empty)
+            .HomePhoneFriend33.Text = If(homePhoneFriend33, String.Empty)
+            .MobilePhoneFriend31.Text = If(mobilePhoneFriend31, String.Empty)
+            .MobilePhoneFriend32.Text = If(mobilePhoneFriend32, String.Empty)
+            .MobilePhoneFriend33.Text = If(mobilePhoneFriend33, String.Empty)
+            .HomePhoneParent31.Text = If(homePhoneParent31, String.Empty)
+            .HomePhoneParent32.Text = If(homePhoneParent32, String.Empty)
+            .HomePhoneParent33.Text = If(homePhoneParent33, String.Empty)
+            .MobilePhoneParent31.Text = If(mobilePhoneParent31, String.Empty)
+            .MobilePhoneParent32.Text = If(mobilePhoneParent32, String.Empty)
+            .MobilePhoneParent33.Text = If(mobilePhoneParent33, String.Empty)
             .EmailAddress31.Text = emailAddress31
             .EmailAddress32.Text = emailAddress32
             .EmailAddress33.Text = emailAddress33
             .SchoolName31.Text = schoolName31
             .SchoolName32.Text = schoolName32
             .SchoolName33.Text = schoolName33
-            .SchoolPhone31.Text = schoolPhone31
-            .SchoolPhone32.Text = schoolPhone32
-            .SchoolPhone33.Text = schoolPhone33
+            .SchoolPhone31.Text = If(schoolPhone31, String.Empty)
+            .SchoolPhone32.Text = If(schoolPhone32, String.Empty)
+            .SchoolPhone33.Text = If(schoolPhone33, String.Empty)
             .AOLUserName3.Text = AOLUserName3
             .AOLPassword3.Text = AOLPassword3
             .YahooUserName3.Text = YahooUserName3
@@ -887,22 +887,22 @@ MainForm.MothersName30.Text}
             .City35.Text = city35
             .State34.Text = state34
             .State35.Text = state35
-            .Zip34.Text = zip34
-            .Zip35.Text = zip35
-            .HomePhoneFriend34.Text = homePhoneFriend34
-            .HomePhoneFriend35.Text = homePhoneFriend35
-            .MobilePhoneFriend34.Text = mobilePhoneFriend34
-            .MobilePhoneFriend35.Text = mobilePhoneFriend35
-            .HomePhoneParent34.Text = homePhoneParent34
-            .HomePhoneParent35.Text = homePhoneParent35
-            .MobilePhoneParent34.Text = mobilePhoneParent34
-            .MobilePhoneParent35.Text = mobilePhoneParent35
+            .Zip34.Text = If(zip34, String.Empty)
+            .Zip35.Text = If(zip35, String.Empty)
+            .HomePhoneFriend34.Text = If(homePhoneFriend34, String.Empty)
+            .HomePhoneFriend35.Text = If(homePhoneFriend35, String.Empty)
+            .MobilePhoneFriend34.Text = If(mobilePhoneFriend34, String.Empty)
+            .MobilePhoneFriend35.Text = If(mobilePhoneFriend35, String.Empty)
+            .HomePhoneParent34.Text = If(homePhoneParent34, String.Empty)
+            .HomePhoneParent35.Text = If(homePhoneParent35, String.Empty)
+            .MobilePhoneParent34.Text = If(mobilePhoneParent34, String.Empty)
+            .MobilePhoneParent35.Text = If(mobilePhoneParent35, String.Empty)
             .EmailAddress34.Text = emailAddress34
             .EmailAddress35.Text = emailAddress35
             .SchoolName34.Text = schoolName34
             .SchoolName35.Text = schoolName35
-            .SchoolPhone34.Text = schoolPhone34
-            .SchoolPhone35.Text = schoolPhone35
+            .SchoolPhone34.Text = If(schoolPhone34, String.Empty)
+            .SchoolPhone35.Text = If(schoolPhone35, String.Empty)
 
             ' Slots 6 to 10 follow the same suffix order as SaveData: 36, 37, 38, 39, then 30 for
             ' slot 10.
@@ -959,37 +959,37 @@ MainForm.MothersName30.Text}
             .State39.Text = state39
             .State30.Text = state30
 
-            .Zip36.Text = zip36
-            .Zip37.Text = zip37
-            .Zip38.Text = zip38
-            .Zip39.Text = zip39
-            .Zip30.Text = zip30
+            .Zip36.Text = If(zip36, String.Empty)
+            .Zip37.Text = If(zip37, String.Empty)
+            .Zip38.Text = If(zip38, String.Empty)
+            .Zip39.Text = If(zip39, String.Empty)
+            .Zip30.Text = If(zip30, String.Empty)
 
-            .HomePhoneFriend36.Text = homePhoneFriend36
-            .HomePhoneFriend37.Text = homePhoneFriend37
-            .HomePhoneFriend38.Text = homePhoneFriend38
-            .HomePhoneFriend39.Text = homePhoneFriend39
-            .HomePhoneFriend30.Text = homePhoneFriend30
-
-
-            .MobilePhoneFriend36.Text = mobilePhoneFriend36
-            .MobilePhoneFriend37.Text = mobilePhoneFriend37
-            .MobilePhoneFriend38.Text = mobilePhoneFriend38
-            .MobilePhoneFriend39.Text = mobilePhoneFriend39
-            .MobilePhoneFriend30.Text = mobilePhoneFriend30
-
-            .HomePhoneParent36.Text = homePhoneParent36
-            .HomePhoneParent37.Text = homePhoneParent37
-            .HomePhoneParent38.Text = homePhoneParent38
-            .HomePhoneParent39.Text = homePhoneParent39
-            .HomePhoneParent30.Text = homePhoneParent30
+            .HomePhoneFriend36.Text = If(homePhoneFriend36, String.Empty)
+            .HomePhoneFriend37.Text = If(homePhoneFriend37, String.Empty)
+            .HomePhoneFriend38.Text = If(homePhoneFriend38, String.Empty)
+            .HomePhoneFriend39.Text = If(homePhoneFriend39, String.Empty)
+            .HomePhoneFriend30.Text = If(homePhoneFriend30, String.Empty)
 
 
-            .MobilePhoneParent36.Text = mobilePhoneParent36
-            .MobilePhoneParent37.Text = mobilePhoneParent37
-            .MobilePhoneParent38.Text = mobilePhoneParent38
-            .MobilePhoneParent39.Text = mobilePhoneParent39
-            .MobilePhoneParent30.Text = mobilePhoneParent30
+            .MobilePhoneFriend36.Text = If(mobilePhoneFriend36, String.Empty)
+            .MobilePhoneFriend37.Text = If(mobilePhoneFriend37, String.Empty)
+            .MobilePhoneFriend38.Text = If(mobilePhoneFriend38, String.Empty)
+            .MobilePhoneFriend39.Text = If(mobilePhoneFriend39, String.Empty)
+            .MobilePhoneFriend30.Text = If(mobilePhoneFriend30, String.Empty)
+
+            .HomePhoneParent36.Text = If(homePhoneParent36, String.Empty)
+            .HomePhoneParent37.Text = If(homePhoneParent37, String.Empty)
+            .HomePhoneParent38.Text = If(homePhoneParent38, String.Empty)
+            .HomePhoneParent39.Text = If(homePhoneParent39, String.Empty)
+            .HomePhoneParent30.Text = If(homePhoneParent30, String.Empty)
+
+
+            .MobilePhoneParent36.Text = If(mobilePhoneParent36, String.Empty)
+            .MobilePhoneParent37.Text = If(mobilePhoneParent37, String.Empty)
+            .MobilePhoneParent38.Text = If(mobilePhoneParent38, String.Empty)
+            .MobilePhoneParent39.Text = If(mobilePhoneParent39, String.Empty)
+            .MobilePhoneParent30.Text = If(mobilePhoneParent30, String.Empty)
 
             .EmailAddress36.Text = emailAddress36
             .EmailAddress37.Text = emailAddress37
@@ -1003,11 +1003,11 @@ MainForm.MothersName30.Text}
             .SchoolName39.Text = schoolName39
             .SchoolName30.Text = schoolName30
 
-            .SchoolPhone36.Text = schoolPhone36
-            .SchoolPhone37.Text = schoolPhone37
-            .SchoolPhone38.Text = schoolPhone38
-            .SchoolPhone39.Text = schoolPhone39
-            .SchoolPhone30.Text = schoolPhone30
+            .SchoolPhone36.Text = If(schoolPhone36, String.Empty)
+            .SchoolPhone37.Text = If(schoolPhone37, String.Empty)
+            .SchoolPhone38.Text = If(schoolPhone38, String.Empty)
+            .SchoolPhone39.Text = If(schoolPhone39, String.Empty)
+            .SchoolPhone30.Text = If(schoolPhone30, String.Empty)
         End With
 
     End Sub
@@ -1045,30 +1045,30 @@ MainForm.MothersName30.Text}
             .State31.Text = Nothing
             .State32.Text = Nothing
             .State33.Text = Nothing
-            .Zip31.Text = Nothing
-            .Zip32.Text = Nothing
-            .Zip33.Text = Nothing
-            .HomePhoneFriend31.Text = Nothing
-            .HomePhoneFriend32.Text = Nothing
-            .HomePhoneFriend33.Text = Nothing
-            .MobilePhoneFriend31.Text = Nothing
-            .MobilePhoneFriend32.Text = Nothing
-            .MobilePhoneFriend33.Text = Nothing
-            .HomePhoneParent31.Text = Nothing
-            .HomePhoneParent32.Text = Nothing
-            .HomePhoneParent33.Text = Nothing
-            .MobilePhoneParent31.Text = Nothing
-            .MobilePhoneParent32.Text = Nothing
-            .MobilePhoneParent33.Text = Nothing
+            .Zip31.Text = String.Empty
+            .Zip32.Text = String.Empty
+            .Zip33.Text = String.Empty
+            .HomePhoneFriend31.Text = String.Empty
+            .HomePhoneFriend32.Text = String.Empty
+            .HomePhoneFriend33.Text = String.Empty
+            .MobilePhoneFriend31.Text = String.Empty
+            .MobilePhoneFriend32.Text = String.Empty
+            .MobilePhoneFriend33.Text = String.Empty
+            .HomePhoneParent31.Text = String.Empty
+            .HomePhoneParent32.Text = String.Empty
+            .HomePhoneParent33.Text = String.Empty
+            .MobilePhoneParent31.Text = String.Empty
+            .MobilePhoneParent32.Text = String.Empty
+            .MobilePhoneParent33.Text = String.Empty
             .EmailAddress31.Text = Nothing
             .EmailAddress32.Text = Nothing
             .EmailAddress33.Text = Nothing
             .SchoolName31.Text = Nothing
             .SchoolName32.Text = Nothing
             .SchoolName33.Text = Nothing
-            .SchoolPhone31.Text = Nothing
-            .SchoolPhone32.Text = Nothing
-            .SchoolPhone33.Text = Nothing
+            .SchoolPhone31.Text = String.Empty
+            .SchoolPhone32.Text = String.Empty
+            .SchoolPhone33.Text = String.Empty
             .AOLUserName3.Text = Nothing
             .AOLPassword3.Text = Nothing
             .YahooUserName3.Text = Nothing
@@ -1109,24 +1109,24 @@ MainForm.MothersName30.Text}
             .City35.Text = Nothing
             .State34.Text = Nothing
             .State35.Text = Nothing
-            .Zip34.Text = Nothing
-            .Zip35.Text = Nothing
-            .HomePhoneFriend34.Text = Nothing
-            .HomePhoneFriend35.Text = Nothing
-            .MobilePhoneFriend34.Text = Nothing
-            .MobilePhoneFriend35.Text = Nothing
-            .HomePhoneParent34.Text = Nothing
-            .HomePhoneParent35.Text = Nothing
-            .MobilePhoneParent34.Text = Nothing
-            .MobilePhoneParent35.Text = Nothing
+            .Zip34.Text = String.Empty
+            .Zip35.Text = String.Empty
+            .HomePhoneFriend34.Text = String.Empty
+            .HomePhoneFriend35.Text = String.Empty
+            .MobilePhoneFriend34.Text = String.Empty
+            .MobilePhoneFriend35.Text = String.Empty
+            .HomePhoneParent34.Text = String.Empty
+            .HomePhoneParent35.Text = String.Empty
+            .MobilePhoneParent34.Text = String.Empty
+            .MobilePhoneParent35.Text = String.Empty
             .EmailAddress34.Text = Nothing
             .EmailAddress35.Text = Nothing
             .SchoolName34.Text = Nothing
             .SchoolName35.Text = Nothing
-            .SchoolPhone34.Text = Nothing
+            .SchoolPhone34.Text = String.Empty
 
 
-            .SchoolPhone35.Text = Nothing
+            .SchoolPhone35.Text = String.Empty
 
             ' Clears slots 6 to 10, with suffix 30 as slot 10, in the same groups as LoadGui.
             .FirstName36.Text = Nothing
@@ -1182,35 +1182,35 @@ MainForm.MothersName30.Text}
             .State39.Text = Nothing
             .State30.Text = Nothing
 
-            .Zip36.Text = Nothing
-            .Zip37.Text = Nothing
-            .Zip38.Text = Nothing
-            .Zip39.Text = Nothing
-            .Zip30.Text = Nothing
+            .Zip36.Text = String.Empty
+            .Zip37.Text = String.Empty
+            .Zip38.Text = String.Empty
+            .Zip39.Text = String.Empty
+            .Zip30.Text = String.Empty
 
-            .HomePhoneFriend36.Text = Nothing
-            .HomePhoneFriend37.Text = Nothing
-            .HomePhoneFriend38.Text = Nothing
-            .HomePhoneFriend39.Text = Nothing
-            .HomePhoneFriend30.Text = Nothing
+            .HomePhoneFriend36.Text = String.Empty
+            .HomePhoneFriend37.Text = String.Empty
+            .HomePhoneFriend38.Text = String.Empty
+            .HomePhoneFriend39.Text = String.Empty
+            .HomePhoneFriend30.Text = String.Empty
 
-            .MobilePhoneFriend36.Text = Nothing
-            .MobilePhoneFriend37.Text = Nothing
-            .MobilePhoneFriend38.Text = Nothing
-            .MobilePhoneFriend39.Text = Nothing
-            .MobilePhoneFriend30.Text = Nothing
+            .MobilePhoneFriend36.Text = String.Empty
+            .MobilePhoneFriend37.Text = String.Empty
+            .MobilePhoneFriend38.Text = String.Empty
+            .MobilePhoneFriend39.Text = String.Empty
+            .MobilePhoneFriend30.Text = String.Empty
 
-            .HomePhoneParent36.Text = Nothing
-            .HomePhoneParent37.Text = Nothing
-            .HomePhoneParent38.Text = Nothing
-            .HomePhoneParent39.Text = Nothing
-            .HomePhoneParent30.Text = Nothing
+            .HomePhoneParent36.Text = String.Empty
+            .HomePhoneParent37.Text = String.Empty
+            .HomePhoneParent38.Text = String.Empty
+            .HomePhoneParent39.Text = String.Empty
+            .HomePhoneParent30.Text = String.Empty
 
-            .MobilePhoneParent36.Text = Nothing
-            .MobilePhoneParent37.Text = Nothing
-            .MobilePhoneParent38.Text = Nothing
-            .MobilePhoneParent39.Text = Nothing
-            .MobilePhoneParent30.Text = Nothing
+            .MobilePhoneParent36.Text = String.Empty
+            .MobilePhoneParent37.Text = String.Empty
+            .MobilePhoneParent38.Text = String.Empty
+            .MobilePhoneParent39.Text = String.Empty
+            .MobilePhoneParent30.Text = String.Empty
 
             .EmailAddress36.Text = Nothing
             .EmailAddress37.Text = Nothing
@@ -1224,11 +1224,11 @@ MainForm.MothersName30.Text}
             .SchoolName39.Text = Nothing
             .SchoolName30.Text = Nothing
 
-            .SchoolPhone36.Text = Nothing
-            .SchoolPhone37.Text = Nothing
-            .SchoolPhone38.Text = Nothing
-            .SchoolPhone39.Text = Nothing
-            .SchoolPhone30.Text = Nothing
+            .SchoolPhone36.Text = String.Empty
+            .SchoolPhone37.Text = String.Empty
+            .SchoolPhone38.Text = String.Empty
+            .SchoolPhone39.Text = String.Empty
+            .SchoolPhone30.Text = String.Empty
 
 
         End With
