@@ -53,6 +53,13 @@ Public Class ChildRecordTests
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
+    ''' <summary>
+    ''' Raises a control's event as the user would (the form is not shown, so PerformClick does nothing).
+    ''' </summary>
+    Private Shared Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
     Private Shared Function PictureFile(ByVal name As String, ByVal color As Color) As String
         Dim file As String = Path.Combine(Dir, name)
         Using bmp As New Bitmap(64, 48)
@@ -100,10 +107,9 @@ Public Class ChildRecordTests
         f.SchoolCity31.Text = "Alba"
         f.SchoolCity32.Text = "Brno"
         f.CurrentHealthInformationControl1.PhysicianName = "Dr Lund"
-        Answer(Sub() f.Add1.PerformClick(), PictureFile("face.jpg", Color.Red))
+        Answer(Sub() Raise(f.Add1, "OnClick", EventArgs.Empty), PictureFile("face.jpg", Color.Red))
         Dim print As String = PictureFile("print.jpg", Color.Gray)
-        Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {print}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.RightMiddle, {drop})
+        Raise(f.RightMiddle, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {print}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
 
         Dim said = Answer(Sub() f.SaveToolStripMenuItem.PerformClick(), target)
         Assert.Contains("EFT Saved Successfully.", said)
