@@ -61,6 +61,7 @@ Partial Public Class MainForm
         If image6Set = True Then
             FileUtils.AddType10RecordImage(image6File, Constants.C_BACK)
         End If
+        AddDroppedFingerprints()
 
         Return True
     End Function

@@ -390,6 +390,8 @@ Partial Public Class MainForm
         image4Set = False : image5Set = False : image6Set = False
         image1File = String.Empty : image2File = String.Empty : image3File = String.Empty
         image4File = String.Empty : image5File = String.Empty : image6File = String.Empty
+        fpImage_RThumbPSet = False : fpImage_RIndexPSet = False : fpImage_RMiddlePSet = False : fpImage_RRingPSet = False : fpImage_RLittlePSet = False
+        fpImage_LThumbPSet = False : fpImage_LIndexPSet = False : fpImage_LMiddlePSet = False : fpImage_LRingPSet = False : fpImage_LLittlePSet = False
         ToolStripStatusLabel1.Text = String.Empty
         isEftFileOpen = False
         isEftRecentlySaved = False
@@ -543,6 +545,30 @@ Partial Public Class MainForm
             .lfinger5 = FingerprintImage(10, C_LLITTLE)
         End With
         childFingerPrintData.LoadGui()
+    End Sub
+
+    ''' <summary>
+    ''' Dropped prints go into the record on save as Type-10 images under their finger's name, as
+    ''' the photos do under theirs.
+    ''' </summary>
+    Private Sub AddDroppedFingerprints()
+        AddDroppedFingerprint(fpImage_RThumbPSet, fpImage_RThumbFile, C_RTHUMB)
+        AddDroppedFingerprint(fpImage_RIndexPSet, fpImage_RIndexFile, C_RINDEX)
+        AddDroppedFingerprint(fpImage_RMiddlePSet, fpImage_RMiddleFile, C_RMIDDLE)
+        AddDroppedFingerprint(fpImage_RRingPSet, fpImage_RRingFile, C_RRING)
+        AddDroppedFingerprint(fpImage_RLittlePSet, fpImage_RLittleFile, C_RLITTLE)
+        AddDroppedFingerprint(fpImage_LThumbPSet, fpImage_LThumbFile, C_LTHUMB)
+        AddDroppedFingerprint(fpImage_LIndexPSet, fpImage_LIndexFile, C_LINDEX)
+        AddDroppedFingerprint(fpImage_LMiddlePSet, fpImage_LMiddleFile, C_LMIDDLE)
+        AddDroppedFingerprint(fpImage_LRingPSet, fpImage_LRingFile, C_LRING)
+        AddDroppedFingerprint(fpImage_LLittlePSet, fpImage_LLittleFile, C_LLITTLE)
+    End Sub
+
+    Private Sub AddDroppedFingerprint(ByVal dropped As Boolean, ByVal file As String, ByVal finger As String)
+        If dropped Then
+            FileUtils.RemoveType10RecordImage(finger)
+            FileUtils.AddType10RecordImage(file, finger)
+        End If
     End Sub
 
     Private Function FingerprintImage(ByVal fingerCode As Integer, ByVal customType As String) As Image
