@@ -41,6 +41,7 @@ Partial Public Class MainForm
         FileUtils.RemoveType10RecordImage(Constants.C_MARK1)
         FileUtils.RemoveType10RecordImage(Constants.C_MARK2)
         FileUtils.RemoveType10RecordImage(Constants.C_BACK)
+        StoreDroppedFingerprints(False)
 
         ' A slot is added only when its flag is True; the matching file name is not checked here.
         If image1Set = True Then
@@ -61,7 +62,7 @@ Partial Public Class MainForm
         If image6Set = True Then
             FileUtils.AddType10RecordImage(image6File, Constants.C_BACK)
         End If
-        AddDroppedFingerprints()
+        StoreDroppedFingerprints(True)
 
         Return True
     End Function

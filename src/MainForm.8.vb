@@ -549,25 +549,28 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Dropped prints go into the record on save as Type-10 images under their finger's name, as
-    ''' the photos do under theirs.
+    ''' the photos do under theirs: first all old images are removed (add False), then the new ones
+    ''' added (add True), since a name not found in the record falls back to a Type-10 by position.
     ''' </summary>
-    Private Sub AddDroppedFingerprints()
-        AddDroppedFingerprint(fpImage_RThumbPSet, fpImage_RThumbFile, C_RTHUMB)
-        AddDroppedFingerprint(fpImage_RIndexPSet, fpImage_RIndexFile, C_RINDEX)
-        AddDroppedFingerprint(fpImage_RMiddlePSet, fpImage_RMiddleFile, C_RMIDDLE)
-        AddDroppedFingerprint(fpImage_RRingPSet, fpImage_RRingFile, C_RRING)
-        AddDroppedFingerprint(fpImage_RLittlePSet, fpImage_RLittleFile, C_RLITTLE)
-        AddDroppedFingerprint(fpImage_LThumbPSet, fpImage_LThumbFile, C_LTHUMB)
-        AddDroppedFingerprint(fpImage_LIndexPSet, fpImage_LIndexFile, C_LINDEX)
-        AddDroppedFingerprint(fpImage_LMiddlePSet, fpImage_LMiddleFile, C_LMIDDLE)
-        AddDroppedFingerprint(fpImage_LRingPSet, fpImage_LRingFile, C_LRING)
-        AddDroppedFingerprint(fpImage_LLittlePSet, fpImage_LLittleFile, C_LLITTLE)
+    Private Sub StoreDroppedFingerprints(ByVal add As Boolean)
+        StoreDroppedFingerprint(add, fpImage_RThumbPSet, fpImage_RThumbFile, C_RTHUMB)
+        StoreDroppedFingerprint(add, fpImage_RIndexPSet, fpImage_RIndexFile, C_RINDEX)
+        StoreDroppedFingerprint(add, fpImage_RMiddlePSet, fpImage_RMiddleFile, C_RMIDDLE)
+        StoreDroppedFingerprint(add, fpImage_RRingPSet, fpImage_RRingFile, C_RRING)
+        StoreDroppedFingerprint(add, fpImage_RLittlePSet, fpImage_RLittleFile, C_RLITTLE)
+        StoreDroppedFingerprint(add, fpImage_LThumbPSet, fpImage_LThumbFile, C_LTHUMB)
+        StoreDroppedFingerprint(add, fpImage_LIndexPSet, fpImage_LIndexFile, C_LINDEX)
+        StoreDroppedFingerprint(add, fpImage_LMiddlePSet, fpImage_LMiddleFile, C_LMIDDLE)
+        StoreDroppedFingerprint(add, fpImage_LRingPSet, fpImage_LRingFile, C_LRING)
+        StoreDroppedFingerprint(add, fpImage_LLittlePSet, fpImage_LLittleFile, C_LLITTLE)
     End Sub
 
-    Private Sub AddDroppedFingerprint(ByVal dropped As Boolean, ByVal file As String, ByVal finger As String)
-        If dropped Then
-            FileUtils.RemoveType10RecordImage(finger)
+    Private Sub StoreDroppedFingerprint(ByVal add As Boolean, ByVal dropped As Boolean, ByVal file As String, ByVal finger As String)
+        If Not dropped Then Return
+        If add Then
             FileUtils.AddType10RecordImage(file, finger)
+        Else
+            FileUtils.RemoveType10RecordImage(finger)
         End If
     End Sub
 

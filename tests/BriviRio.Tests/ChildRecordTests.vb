@@ -99,9 +99,9 @@ Public Class ChildRecordTests
         f.New_Click(Nothing, EventArgs.Empty)
         f.FirstName.Text = "Anna"
         f.LastName.Text = "Berg"
-        f.newParentHomePhone2.Text = "(555)111-2222"
-        f.newParentWorkPhone2.Text = "(555)333-4444"
-        f.newParent2WorkPhone2.Text = "(555)555-6666"
+        f.newParentHomePhone2.Text = "(555) 111-2222"
+        f.newParentWorkPhone2.Text = "(555) 333-4444"
+        f.newParent2WorkPhone2.Text = "(555) 555-6666"
         f.EyeColorComboBox.SelectedItem = "Green"
         f.FirstName31.Text = "Carl"
         f.SchoolCity31.Text = "Alba"
@@ -121,9 +121,9 @@ Public Class ChildRecordTests
 
         Assert.Equal("Anna", f.FirstName.Text)
         Assert.Equal("Berg", f.LastName.Text)
-        Assert.Equal("(555)111-2222", f.newParentHomePhone2.Text)
-        Assert.Equal("(555)333-4444", f.newParentWorkPhone2.Text)
-        Assert.Equal("(555)555-6666", f.newParent2WorkPhone2.Text)
+        Assert.Equal("(555) 111-2222", f.newParentHomePhone2.Text)
+        Assert.Equal("(555) 333-4444", f.newParentWorkPhone2.Text)
+        Assert.Equal("(555) 555-6666", f.newParent2WorkPhone2.Text)
         Assert.Equal("Green", f.EyeColorComboBox.SelectedItem)
         Assert.Equal("Carl", f.FirstName31.Text)
         Dim city31 As String = Nothing, city32 As String = Nothing
