@@ -21,7 +21,7 @@ Partial Public Class MainForm
         progDlg.Title = Constants.C_TITLE_INITIATE_ALERT
         progDlg.Message = Constants.C_MSG_INITIATE_ALERT & vbCrLf & Constants.C_MSG_ATTEMPT_MULTIPART
         progDlg.Display()
-        AlertUtils.IssueAlert(sTmpEFTPath)
+        AlertUtils.IssueAlert(EFTTmpPath())
         Dim result As String = AlertUtils.uploadFileUsingWebService(activationCode)
         progDlg.Close()
 

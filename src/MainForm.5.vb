@@ -36,7 +36,7 @@ Partial Public Class MainForm
 
 #Region "Tab Control Events"
 
-    Private Sub DocumentsTabUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocumentsTabUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentsTabUpload.Click
 
         OpenFileDialog1.InitialDirectory = initialDirDocuments
 
@@ -102,7 +102,7 @@ Partial Public Class MainForm
     ''' Clicking the sorted column again toggles the order. Clicking another column starts
     ''' ascending.
     ''' </summary>
-    Private Sub VideosTabFileList_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs)
+    Private Sub VideosTabFileList_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs) Handles VideosTabFileList.ColumnClick
 
         Dim clickedCol As ColumnHeader = VideosTabFileList.Columns(e.Column)
         Dim newSortOrder As System.Windows.Forms.SortOrder
@@ -136,7 +136,7 @@ Partial Public Class MainForm
         VideosTabFileList.Sort()
     End Sub
 
-    Private Sub VideosTabFileList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VideosTabFileList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles VideosTabFileList.DoubleClick
 
         Dim sic As ListView.SelectedListViewItemCollection = VideosTabFileList.SelectedItems
 
@@ -162,7 +162,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideosTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideosTabDeleteFile.Click
 
         Dim sic As ListView.SelectedListViewItemCollection
         Dim filename As String
@@ -197,7 +197,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocumentsTabDeleteFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentsTabDeleteFile.Click
 
         Dim sic As ListView.SelectedListViewItemCollection
         Dim category As String
@@ -236,7 +236,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabFileList_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub VideosTabFileList_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles VideosTabFileList.DragEnter
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -244,7 +244,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabFileList_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DocumentsTabFileList_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DocumentsTabFileList.DragEnter
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -252,7 +252,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DocumentsTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DocumentsTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DocumentsTabFileList.DragDrop
         Try
             ' Only the first dropped file is taken, and the rest are ignored. Data that is not a
             ' file list throws into the outer catch.
@@ -300,7 +300,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VideosTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub VideosTabFileList_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles VideosTabFileList.DragDrop
         Try
             Dim fileNameAndPath As String = CType(e.Data.GetData(DataFormats.FileDrop), Array).GetValue(0).ToString()
 
@@ -330,7 +330,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconsToolStripMenuItem.Click, btnIconView.Click, btnIconView2.Click
 
         DetailsToolStripMenuItem.Checked = False
         IconsToolStripMenuItem.Checked = True
@@ -353,7 +353,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailsToolStripMenuItem.Click, btnDetailsView.Click, btnDetailsView2.Click
 
         IconsToolStripMenuItem.Checked = False
         DetailsToolStripMenuItem.Checked = True
@@ -381,7 +381,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Any exception here, including from the dialog, is dropped, and the list is not refreshed.
     ''' </summary>
-    Private Sub ChangeDocumentCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChangeDocumentCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeDocumentCategoryToolStripMenuItem.Click
 
         Try
             If DocumentsTabFileList.SelectedItems.Count > 0 Then
@@ -401,20 +401,20 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Tab Navigation Events"
-    Private Sub MedicalNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MedicalNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalNextButton.Click
         TabControl1.SelectedIndex = 6
     End Sub
 
-    Private Sub VideoTabNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideoTabNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoTabNextButton.Click
         TabControl1.SelectedIndex = 7
     End Sub
 
-    Private Sub VideoTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VideoTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoTabPrevButton.Click
         TabControl1.SelectedIndex = 5
         WhiteWizardBar6.Focus()
     End Sub
 
-    Private Sub DocsTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DocsTabPrevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocsTabPrevButton.Click
         TabControl1.SelectedIndex = 6
     End Sub
 
@@ -478,7 +478,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RepordCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RepordCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepordCardToolStripMenuItem.Click
 
         ' These strings double as group keys and folder names under documents, so their spelling
         ' must match both.
@@ -486,49 +486,49 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub AwardCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AwardCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AwardCertificateToolStripMenuItem.Click
 
         ChangeCat("Award")
 
     End Sub
 
-    Private Sub DiplomaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DiplomaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiplomaToolStripMenuItem.Click
 
         ChangeCat("Diploma")
 
     End Sub
 
-    Private Sub DeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeedToolStripMenuItem.Click
 
         ChangeCat("Deed")
 
     End Sub
 
-    Private Sub WillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WillToolStripMenuItem.Click
 
         ChangeCat("Will")
 
     End Sub
 
-    Private Sub TitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleToolStripMenuItem.Click
 
         ChangeCat("Title")
 
     End Sub
 
-    Private Sub OfficeVisitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OfficeVisitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OfficeVisitToolStripMenuItem.Click
 
         ChangeCat("Office Visit")
 
     End Sub
 
-    Private Sub OtherMedicalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OtherMedicalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherMedicalToolStripMenuItem.Click
 
         ChangeCat("Other Medical")
 
     End Sub
 
-    Private Sub InsuranceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsuranceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsuranceToolStripMenuItem.Click
 
         ChangeCat("Insurance")
 
@@ -540,15 +540,15 @@ Partial Public Class MainForm
     ''' <summary>
     ''' New_Click reads NewStartOption, so it must be set before the call.
     ''' </summary>
-    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         NewStartOption = 0
         Call New_Click(sender, e)
     End Sub
-    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
         NewStartOption = 5
         Call New_Click(sender, e)
     End Sub
-    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
         NewStartOption = 7
         Call New_Click(sender, e)
     End Sub
@@ -560,7 +560,7 @@ Partial Public Class MainForm
     ''' ShowDraggedPicture must run first so BackgroundImage holds the dropped image when
     ''' FingerAddedDragEvent reads it.
     ''' </summary>
-    Private Sub RightThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightThumb.DragDrop
 
         ImageUtils.ShowDraggedPicture(RightThumb, sender, e)
         ImageUtils.FingerAddedDragEvent(RightThumb.BackgroundImage, fpImage_RThumbFile, C_RTHUMB)
@@ -572,7 +572,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightIndex.DragDrop
 
         ImageUtils.ShowDraggedPicture(RightIndex, sender, e)
         ImageUtils.FingerAddedDragEvent(RightIndex.BackgroundImage, fpImage_RIndexFile, C_RINDEX)
@@ -583,9 +583,9 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightMiddle.DragDrop
         ImageUtils.ShowDraggedPicture(RightMiddle, sender, e)
-        ImageUtils.FingerAddedDragEvent(RightMiddle.BackgroundImage, fpImage_RMiddleFile, C_RINDEX)
+        ImageUtils.FingerAddedDragEvent(RightMiddle.BackgroundImage, fpImage_RMiddleFile, C_RMIDDLE)
 
         If RightMiddle.BackgroundImage IsNot Nothing Then
             fpImage_RMiddlePSet = True
@@ -593,7 +593,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RightRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightRing.DragDrop
         ImageUtils.ShowDraggedPicture(RightRing, sender, e)
         ImageUtils.FingerAddedDragEvent(RightRing.BackgroundImage, fpImage_RRingFile, C_RRING)
 
@@ -602,7 +602,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub RightLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub RightLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RightLittle.DragDrop
         ImageUtils.ShowDraggedPicture(RightLittle, sender, e)
         ImageUtils.FingerAddedDragEvent(RightLittle.BackgroundImage, fpImage_RLittleFile, C_RLITTLE)
 
@@ -611,7 +611,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftThumb_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftThumb.DragDrop
         ImageUtils.ShowDraggedPicture(LeftThumb, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftThumb.BackgroundImage, fpImage_LThumbFile, C_LTHUMB)
 
@@ -620,7 +620,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftIndex_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftIndex.DragDrop
         ImageUtils.ShowDraggedPicture(LeftIndex, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftIndex.BackgroundImage, fpImage_LIndexFile, C_LINDEX)
 
@@ -629,7 +629,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftMiddle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftMiddle.DragDrop
         ImageUtils.ShowDraggedPicture(LeftMiddle, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftMiddle.BackgroundImage, fpImage_LMiddleFile, C_LMIDDLE)
 
@@ -638,7 +638,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftRing_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftRing.DragDrop
         ImageUtils.ShowDraggedPicture(LeftRing, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftRing.BackgroundImage, fpImage_LRingFile, C_LRING)
 
@@ -647,7 +647,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub LeftLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub LeftLittle_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles LeftLittle.DragDrop
         ImageUtils.ShowDraggedPicture(LeftLittle, sender, e)
         ImageUtils.FingerAddedDragEvent(LeftLittle.BackgroundImage, fpImage_LLittleFile, C_LLITTLE)
 
