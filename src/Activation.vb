@@ -36,7 +36,7 @@ Public Module Activation
     ''' accepts it.
     ''' </summary>
     Public Function IsLifePrintsEndUserApplicationActivated() As Boolean
-        Dim code As String = ReadValue(C_ACTIVATION_CODE)
+        Dim code As String = GetActivationCode()
         Return Not String.IsNullOrEmpty(code) AndAlso LicenceServer.IsCodeValid(code)
     End Function
 
@@ -59,6 +59,13 @@ Public Module Activation
         Dim installDate As Date = Date.ParseExact(ReadValue(C_INSTALL_DATE), C_DATE_FORMAT, Globalization.CultureInfo.InvariantCulture)
         Dim daysRemaining As Integer = C_DEMO_DAYS - (Date.Today - installDate).Days
         Return Math.Max(0, Math.Min(C_DEMO_DAYS, daysRemaining))
+    End Function
+
+    ''' <summary>
+    ''' The code the licence server accepted, or Nothing while in the trial.
+    ''' </summary>
+    Public Function GetActivationCode() As String
+        Return ReadValue(C_ACTIVATION_CODE)
     End Function
 
     Private Function ReadValue(ByVal name As String) As String

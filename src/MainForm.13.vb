@@ -16,7 +16,7 @@ Partial Public Class MainForm
             Return
         End If
 
-        Dim activationCode As String = AlertActivationCode()
+        Dim activationCode As String = Activation.GetActivationCode()
         Dim progDlg As ThreadedProgressIndicatorForm = New ThreadedProgressIndicatorForm
         progDlg.Title = Constants.C_TITLE_INITIATE_ALERT
         progDlg.Message = Constants.C_MSG_INITIATE_ALERT & vbCrLf & Constants.C_MSG_ATTEMPT_MULTIPART
@@ -48,17 +48,6 @@ Partial Public Class MainForm
         If FileUtils.MustForceSaveAsDialog() Then Return Constants.C_ERR_EFT_NOT_SAVED
         If (My.Application.Info.DirectoryPath + "\demo.eft").Equals(sOpenedFile, StringComparison.OrdinalIgnoreCase) Then Return Constants.C_ERR_DEMO_EFT
         Return Nothing
-    End Function
-
-    ''' <summary>
-    ''' The code the program was activated with, by which the alert service and the steps page know the
-    ''' user: Activation keeps the code the licence server accepted under HKEY_CURRENT_USER\Software\GalroVio.
-    ''' Only reached once activated (never in the trial).
-    ''' </summary>
-    Private Function AlertActivationCode() As String
-        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\GalroVio")
-            Return CStr(key.GetValue("ActivationCode"))
-        End Using
     End Function
 
 End Class
