@@ -14,11 +14,11 @@ Public Class PrintTests
         Return File.ReadAllText(F.CreatePrintout(sOption))
     End Function
 
-    ' A filled record with a face photo and ten fingerprints.
-    Private Shared Sub FillRecord()
-        F.FirstName.Text = "ALICE"
-        F.PictureBox2.BackgroundImage = New Bitmap(30, 40)
-        F.image1Set = True
+    ' The sample record (it has a face photo), opened from a copy, with ten fingerprints added.
+    Private Shared Sub OpenRecord()
+        Dim copy As String = Path.Combine(Path.GetTempPath(), "print-" & Guid.NewGuid().ToString("N") & ".eft")
+        File.Copy(Path.Combine(My.Application.Info.DirectoryPath, "demo.eft"), copy)
+        F.OpenEFTFile(copy, Nothing)
         For Each finger As PictureBox In {F.RightThumb, F.RightIndex, F.RightMiddle, F.RightRing, F.RightLittle, F.LeftThumb, F.LeftIndex, F.LeftMiddle, F.LeftRing, F.LeftLittle}
             finger.BackgroundImage = New Bitmap(20, 20)
         Next
@@ -26,18 +26,19 @@ Public Class PrintTests
 
     <Fact>
     Public Sub EveryHtmlPrintoutFillsAllItsTokensFromTheRecord()
-        FillRecord()
+        OpenRecord()
         For Each sOption As String In {C_PRINT_CARDS, C_PRINT_SCHOOL, C_PRINT_NANNY, C_PRINT_FLYER, C_PRINT_MEDICAL}
             Dim html As String = Page(sOption)
-            Assert.Contains("ALICE", html)
+            Assert.Contains("<h2>" + F.FirstName.Text + " ", html)
             Assert.DoesNotContain("###", html)
-            If sOption <> C_PRINT_MEDICAL Then Assert.Contains("<img src= 'image", html)
+            If sOption <> C_PRINT_MEDICAL Then Assert.Matches("<img src= 'image[12].jpg'", html)
         Next
+        F.ClosedEftApplicationState()
     End Sub
 
     <Fact>
     Public Sub FlyerCarriesItsTitleSubtitleAndText()
-        FillRecord()
+        OpenRecord()
         F.FlyerTitle = "MISSING CHILD"
         F.FlyerSubtitle = "Since Monday"
         F.FlyerText = "Last seen at the park"
@@ -45,16 +46,17 @@ Public Class PrintTests
         Assert.Contains("<h1>MISSING CHILD</h1>", html)
         Assert.Contains("<h2>Since Monday</h2>", html)
         Assert.Contains("<p>Last seen at the park</p>", html)
+        F.ClosedEftApplicationState()
     End Sub
 
     <Fact>
     Public Sub CardsLinkTheMedicalPageOnlyWhenTheRecordHasMedicalInformation()
-        FillRecord()
+        OpenRecord()
         File.Delete(F.MedicalInformationXMLFilename)
         Assert.Contains("MEDICAL INFORMATION NOT AVAILABLE", Page(C_PRINT_CARDS))
         File.WriteAllText(F.MedicalInformationXMLFilename, "<PatientSurvey />")
         Assert.Contains("<a href='./" + Path.GetFileName(F.MedicalInformationHTMLFilename) + "'>", Page(C_PRINT_CARDS))
-        File.Delete(F.MedicalInformationXMLFilename)
+        F.ClosedEftApplicationState()
     End Sub
 
     <Fact>
