@@ -115,24 +115,31 @@ Class WebUtils
         End If
 
         'generate the image for the Poice Fingerprint page
-        ImageUtils.SaveImage(MainForm.RightThumb.BackgroundImage, sDir + "\rt", 90)
-        ' The ten fingerprint images are saved unconditionally, so each finger control needs a
-        ' BackgroundImage.
-        ImageUtils.SaveImage(MainForm.RightIndex.BackgroundImage, sDir + "\ri", 90)
-        ImageUtils.SaveImage(MainForm.RightMiddle.BackgroundImage, sDir + "\rm", 90)
-        ImageUtils.SaveImage(MainForm.RightRing.BackgroundImage, sDir + "\rr", 90)
-        ImageUtils.SaveImage(MainForm.RightLittle.BackgroundImage, sDir + "\rl", 90)
-        ImageUtils.SaveImage(MainForm.LeftThumb.BackgroundImage, sDir + "\lt", 90)
-        ImageUtils.SaveImage(MainForm.LeftIndex.BackgroundImage, sDir + "\li", 90)
-        ImageUtils.SaveImage(MainForm.LeftMiddle.BackgroundImage, sDir + "\lm", 90)
-        ImageUtils.SaveImage(MainForm.LeftRing.BackgroundImage, sDir + "\lr", 90)
-        ImageUtils.SaveImage(MainForm.LeftLittle.BackgroundImage, sDir + "\ll", 90)
+        SaveFingerprint(MainForm.RightThumb, sDir + "\rt")
+        SaveFingerprint(MainForm.RightIndex, sDir + "\ri")
+        SaveFingerprint(MainForm.RightMiddle, sDir + "\rm")
+        SaveFingerprint(MainForm.RightRing, sDir + "\rr")
+        SaveFingerprint(MainForm.RightLittle, sDir + "\rl")
+        SaveFingerprint(MainForm.LeftThumb, sDir + "\lt")
+        SaveFingerprint(MainForm.LeftIndex, sDir + "\li")
+        SaveFingerprint(MainForm.LeftMiddle, sDir + "\lm")
+        SaveFingerprint(MainForm.LeftRing, sDir + "\lr")
+        SaveFingerprint(MainForm.LeftLittle, sDir + "\ll")
         strFile = sDir + "\" & Constants.C_PRINTOUT_URL
         ' Append is False, so any earlier printout in sDir is replaced.
         My.Computer.FileSystem.WriteAllText(strFile, printTemplate, False)
         Return strFile
 
     End Function
+
+    ' Saves the print shown in box, or removes an earlier record's copy when the box is empty.
+    Private Shared Sub SaveFingerprint(ByVal box As PictureBox, ByVal sFile As String)
+        If box.BackgroundImage Is Nothing Then
+            File.Delete(sFile + Constants.C_JPG)
+        Else
+            ImageUtils.SaveImage(box.BackgroundImage, sFile, 90)
+        End If
+    End Sub
 
     ' generate an HTML page from controls on a Windows form
     Public Shared Function CreateHtmlPageWithMedicalInfo(ByVal sDir As String, ByVal imgFace As Image, ByVal imgRight As Image, ByVal imgLeft As Image, ByVal imgMark1 As Image, ByVal imgMark2 As Image, ByVal imgBack As Image, ByVal sPrintTemplate As String) As String

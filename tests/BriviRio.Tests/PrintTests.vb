@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 Public Class PrintTests
 
     ' The default instance, the one WebUtils reads.
@@ -14,14 +12,11 @@ Public Class PrintTests
         Return File.ReadAllText(F.CreatePrintout(sOption))
     End Function
 
-    ' The sample record (it has a face photo), opened from a copy, with ten fingerprints added.
+    ' The sample record (a face photo, no fingerprints), opened from a copy.
     Private Shared Sub OpenRecord()
         Dim copy As String = Path.Combine(Path.GetTempPath(), "print-" & Guid.NewGuid().ToString("N") & ".eft")
         File.Copy(Path.Combine(My.Application.Info.DirectoryPath, "demo.eft"), copy)
         F.OpenEFTFile(copy, Nothing)
-        For Each finger As PictureBox In {F.RightThumb, F.RightIndex, F.RightMiddle, F.RightRing, F.RightLittle, F.LeftThumb, F.LeftIndex, F.LeftMiddle, F.LeftRing, F.LeftLittle}
-            finger.BackgroundImage = New Bitmap(20, 20)
-        Next
     End Sub
 
     <Fact>
