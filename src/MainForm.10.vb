@@ -63,12 +63,12 @@ Partial Public Class MainForm
                 lines.Add("Address: " + Address1.Text + " " + Address2.Text + ", " + City.Text + ", " + State.Text + " " + Zip.Text)
                 lines.Add("Home Phone: " + HomePhone.Text)
                 lines.Add("School: " + newSchoolName.Text + " " + newSchoolPhone.Text)
-                lines.Add("Parent / Guardian: " + ParentsName1.Text + " " + ParentsName2.Text + "  Phone: " + ParentsPhone.Text)
-                lines.Add("Parent / Guardian: " + Parents2Name1.Text + " " + Parents2Name2.Text + "  Phone: " + Parents2Phone.Text)
+                lines.Add("Parent / Guardian: " + ParentsName1.Text + " (" + ParentsName2.Text + ")  Phone: " + ParentsPhone.Text)
+                lines.Add("Parent / Guardian: " + Parents2Name1.Text + " (" + Parents2Name2.Text + ")  Phone: " + Parents2Phone.Text)
             Else
                 sFile = getTmpPath() + "\MedicalAuthorization.pdf"
                 lines.Add("Medical Authorization")
-                lines.Add("I, " + ParentsName1.Text + " " + ParentsName2.Text + ", parent or guardian of " + sChild + " (born " + dateOfBirth.Text + "), authorize emergency medical treatment of my child while participating in " + FlyerTitle + ".")
+                lines.Add("I, " + ParentsName1.Text + " (" + ParentsName2.Text + "), parent or guardian of " + sChild + " (born " + dateOfBirth.Text + "), authorize emergency medical treatment of my child while participating in " + FlyerTitle + ".")
                 lines.Add("Parent / Guardian Phone: " + ParentsPhone.Text)
             End If
             lines.Add("Physician: " + CurrentHealthInformationControl1.txtPhysicianName.Text + "  Phone: " + CurrentHealthInformationControl1.msktxtPhysicianPhone.Text)
