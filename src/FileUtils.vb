@@ -79,7 +79,7 @@ Module FileUtils
         If fRecursive = True Then
             directories = System.IO.Directory.GetDirectories(sourceDir)
             For directoryCount = 0 To directories.GetUpperBound(0)
-                directoryNameStartIndex = directories(directoryCount).LastIndexOf("\")
+                directoryNameStartIndex = directories(directoryCount).LastIndexOf(System.IO.Path.DirectorySeparatorChar)
                 directoryName = directories(directoryCount).Substring(directoryNameStartIndex + 1, directories(directoryCount).Length - (directoryNameStartIndex + 1))
                 System.IO.Directory.CreateDirectory(destDir & directoryName)
                 RecursiveCopyFiles(directories(directoryCount), destDir & directoryName, flashDriveIndex, fRecursive, overWrite)
@@ -89,7 +89,7 @@ Module FileUtils
         ' Copy files
         files = System.IO.Directory.GetFiles(sourceDir)
         For fileCount As Integer = 0 To files.GetUpperBound(0)
-            fileNameStartIndex = files(fileCount).LastIndexOf("\")
+            fileNameStartIndex = files(fileCount).LastIndexOf(System.IO.Path.DirectorySeparatorChar)
             fileName = files(fileCount).Substring(fileNameStartIndex + 1, files(fileCount).Length - (fileNameStartIndex + 1))
             fi = New System.IO.FileInfo(files(fileCount))
             If My.Computer.FileSystem.Drives(flashDriveIndex).AvailableFreeSpace <= fi.Length Then
