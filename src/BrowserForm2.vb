@@ -14,6 +14,6 @@ Public Class BrowserForm2
                 MainForm.ShowWelcomeScreen()
             End If
         End With
-        WebBrowser1.Url = Nothing
+        WebBrowser1.Url = New Uri("about:blank")
     End Sub
 End Class
