@@ -31,7 +31,8 @@ Partial Public Class MainForm
         If Not PromptForFlashDriveSave() Then Return "No flash device was found. Please insert a flash device and try again."
 
         UpdateFlashOptionChosen = False
-        ChooseSave.ShowDialog()
+        Dim optionsForm As New ChooseSave
+        optionsForm.ShowDialog()
         If Not UpdateFlashOptionChosen Then Return "The flash device update was cancelled."
 
         If ValidRemovableDriveList.Count = 1 Then
@@ -41,7 +42,9 @@ Partial Public Class MainForm
             flashDriveFreeSpace = drive.AvailableFreeSpace
             flashDriveIndex = 0
         Else
-            ChooseFlashDeviceForm.ShowDialog()
+            rootFlashDriveDirectory = String.Empty
+            Dim driveForm As New ChooseFlashDeviceForm
+            driveForm.ShowDialog()
             If rootFlashDriveDirectory = String.Empty Then Return "The flash device update was cancelled."
         End If
 
