@@ -3,6 +3,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# Mono keeps HKEY_CLASSES_ROOT/LocalMachine machine-wide; the tests get their own.
+export MONO_REGISTRY_PATH="${MONO_REGISTRY_PATH:-$(mktemp -d)}"
 dotnet build tests/BriviRio.Tests/BriviRio.Tests.vbproj -c Debug -nologo -v q
 RUNNER="$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -1)"
 LOG="$(mktemp)"
