@@ -73,8 +73,8 @@ Partial Public Class MainForm
         Dim size As Integer = 0
         Dim numRecords As Integer = 0
         Try
-            FileUtils.OpenEFT(stat, file, EFTTmpPath(), size, numRecords)
             getTmpPath()
+            FileUtils.OpenEFT(stat, file, EFTTmpPath(), size, numRecords)
         Catch ex As Exception
             FileUtils.log("Unable to open " + file, ex)
             stat = 1
