@@ -8,7 +8,7 @@ Partial Public Class MainForm
         If demoMode Then
             Select Case ActivationWarning.ShowDialog()
                 Case DialogResult.Retry
-                    Process.Start(My.Settings.ActivationPurchaseURL)
+                    WebUtils.LaunchWebBrowser(My.Settings.ActivationPurchaseURL)
                 Case DialogResult.Yes
                     ActivateNowToolStripMenuItem_Click(sender, e)
             End Select
