@@ -1,6 +1,6 @@
 ''' <summary>
-''' SecurityUtils: the shipped password decrypts under the program's key, strings and documents
-''' come back from their encrypted form.
+''' SecurityUtils: the shipped password decrypts under the program's key, and a string comes back
+''' from its encrypted form only with the same key (documents: DocumentsVideosTests).
 ''' </summary>
 Public Class SecurityTests
 
@@ -23,20 +23,6 @@ Public Class SecurityTests
         Catch ex As Security.Cryptography.CryptographicException
         End Try
         Assert.NotEqual("new pass", wrong)
-    End Sub
-
-    <Fact>
-    Public Sub DocumentRoundTrip()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "sec-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Dim plain As String = Path.Combine(dir, "doc.txt"), enc As String = plain & ".enc", back As String = plain & ".back"
-        File.WriteAllText(plain, "medical letter")
-        Dim key As Byte() = SecurityUtils.CreateKey("welcome"), iv As Byte() = SecurityUtils.CreateIV("welcome")
-        SecurityUtils.EncryptOrDecryptFile(plain, enc, key, iv, SecurityUtils.CryptoAction.ActionEncrypt)
-        Assert.DoesNotContain("medical", File.ReadAllText(enc))
-        SecurityUtils.EncryptOrDecryptFile(enc, back, key, iv, SecurityUtils.CryptoAction.ActionDecrypt)
-        Assert.Equal("medical letter", File.ReadAllText(back))
-        Directory.Delete(dir, True)
     End Sub
 
 End Class
