@@ -83,21 +83,21 @@ Public Class ImageUtils
 
     ''' <summary>
     ''' A photo slot (C_FACE, C_RIGHT, C_LEFT, C_MARK1, C_MARK2, C_BACK) got an image: its Add button
-    ''' reads "Change", Remove is enabled, and a JPEG copy becomes the slot's file, flagged for the
+    ''' reads "Change", Remove is shown, and a JPEG copy becomes the slot's file, flagged for the
     ''' Type-10 record on save.
     ''' </summary>
     Public Shared Sub PictureAddedEvent(ByVal addButton As Button, ByVal removeButton As Button, ByVal image As Image, ByVal slot As String)
         addButton.Text = Constants.C_CHANGE
-        removeButton.Enabled = True
+        removeButton.Visible = True
         Dim file As String = TempImageFile(slot)
         WriteJpeg(image, file)
         SetSlot(slot, True, file)
     End Sub
 
-    ''' <summary>The slot is empty again: "Add Photo", Remove disabled, no file and no flag.</summary>
+    ''' <summary>The slot is empty again: "Add Photo", Remove hidden, no file and no flag.</summary>
     Public Shared Sub PictureRemovedEvent(ByVal addButton As Button, ByVal removeButton As Button, ByVal slot As String)
         addButton.Text = Constants.C_ADD_PHOTO_TEXT
-        removeButton.Enabled = False
+        removeButton.Visible = False
         SetSlot(slot, False, String.Empty)
     End Sub
 

@@ -38,16 +38,31 @@ Partial Public Class MainForm
         WebUtils.LaunchWebBrowser(ToolStripLabelMessage.Text)
     End Sub
 
+    ''' <summary>
+    ''' The text box that has the focus, followed through nested containers such as the medical
+    ''' user controls; Nothing when the focus is not in a text box.
+    ''' </summary>
+    Private Function FocusedTextBox() As TextBoxBase
+        Dim active As Control = ActiveControl
+        While TypeOf active Is ContainerControl AndAlso CType(active, ContainerControl).ActiveControl IsNot Nothing
+            active = CType(active, ContainerControl).ActiveControl
+        End While
+        Return TryCast(active, TextBoxBase)
+    End Function
+
     Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
-        SendKeys.Send(Constants.C_CTL_X)
+        Dim box As TextBoxBase = FocusedTextBox()
+        If box IsNot Nothing Then box.Cut()
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
-        SendKeys.Send(Constants.C_CTL_C)
+        Dim box As TextBoxBase = FocusedTextBox()
+        If box IsNot Nothing Then box.Copy()
     End Sub
 
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        SendKeys.Send(Constants.C_CTL_V)
+        Dim box As TextBoxBase = FocusedTextBox()
+        If box IsNot Nothing Then box.Paste()
     End Sub
 
     Private Sub PreferencesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreferencesToolStripMenuItem.Click

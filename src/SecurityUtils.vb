@@ -43,14 +43,6 @@ Public Class SecurityUtils
         Return rijndael
     End Function
 
-    Public Shared Function EncryptString128Bit(ByVal plainText As String, ByVal key As String) As String
-        Using rijndael As RijndaelManaged = NewRijndael(CreateKey(key), CreateIV(key))
-            Dim plainBytes As Byte() = Encoding.UTF8.GetBytes(plainText)
-            Dim cipherBytes As Byte() = rijndael.CreateEncryptor().TransformFinalBlock(plainBytes, 0, plainBytes.Length)
-            Return Convert.ToBase64String(cipherBytes)
-        End Using
-    End Function
-
     Public Shared Function DecryptString128Bit(ByVal cipherText As String, ByVal key As String) As String
         Using rijndael As RijndaelManaged = NewRijndael(CreateKey(key), CreateIV(key))
             Dim cipherBytes As Byte() = Convert.FromBase64String(cipherText)

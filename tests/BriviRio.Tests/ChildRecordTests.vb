@@ -2,8 +2,8 @@ Imports System.Drawing
 Imports System.Reflection
 
 ''' <summary>
-''' The child record's life through MainForm: new, save as, open, the sample record, photos and
-''' fingerprints. Modal boxes and file dialogs are answered by Answer, which notes what they said.
+''' The child record's life through MainForm: new, save as, open, the sample record, photos,
+''' fingerprints and the Edit menu. Modal boxes and file dialogs are answered by Answer, which notes what they said.
 ''' </summary>
 Public Class ChildRecordTests
 
@@ -159,6 +159,53 @@ Public Class ChildRecordTests
         Dim said = Answer(Sub() f.SaveToolStripMenuItem.PerformClick(), "")
         Assert.Contains(said, Function(m) m.Contains("Demo.EFT File Should Be Left Intact"))
         Assert.Equal(before, IO.File.ReadAllBytes(demo))
+        f.ClosedEftApplicationState()
+    End Sub
+
+    ''' <summary>
+    ''' Whether the control itself is set visible: the form is not shown, so Visible reads False for
+    ''' every control; Mono keeps the control's own setting in is_visible.
+    ''' </summary>
+    Friend Shared Function SetVisible(ByVal target As Control) As Boolean
+        Return CBool(GetType(Control).GetField("is_visible", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target))
+    End Function
+
+    <Fact>
+    Public Sub PhotoAddedShowsItsRemoveButtonAndRemoveEmptiesTheSlot()
+        Dim f = BriviRio.My.MyProject.Forms.MainForm
+        f.New_Click(Nothing, EventArgs.Empty)
+        Assert.False(SetVisible(f.Remove1))
+        Answer(Sub() Raise(f.Add1, "OnClick", EventArgs.Empty), PictureFile("slot1.jpg", Color.Blue))
+        Assert.True(SetVisible(f.Remove1))
+        Assert.Equal("Change", f.Add1.Text)
+
+        Raise(f.Remove1, "OnClick", EventArgs.Empty)
+        Assert.False(SetVisible(f.Remove1))
+        Assert.Equal("Add Photo", f.Add1.Text)
+        Assert.NotEqual(64, f.PictureBox2.BackgroundImage.Width)
+        Assert.False(f.image1Set)
+        f.ClosedEftApplicationState()
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCutsCopiesAndPastesInTheFocusedTextBox()
+        Dim f = BriviRio.My.MyProject.Forms.MainForm
+        f.New_Click(Nothing, EventArgs.Empty)
+        f.NickName.Text = "Bunny"
+        f.NickName.SelectAll()
+        f.ActiveControl = f.NickName
+        f.CopyToolStripMenuItem.PerformClick()
+        f.ActiveControl = f.Address2
+        f.PasteToolStripMenuItem.PerformClick()
+        Assert.Equal("Bunny", f.Address2.Text)
+
+        Dim physician As TextBox = f.CurrentHealthInformationControl1.txtPhysicianName
+        physician.Text = "Dr Lund"
+        physician.SelectAll()
+        f.ActiveControl = physician
+        f.CutToolStripMenuItem.PerformClick()
+        Assert.Equal("", physician.Text)
+        Assert.Equal("Dr Lund", Clipboard.GetText())
         f.ClosedEftApplicationState()
     End Sub
 

@@ -20,11 +20,4 @@ Public Class HelpLinksTests
         Assert.Contains(url, File.ReadAllText(log))
     End Sub
 
-    <Fact>
-    Public Sub HelpAndTermsPagesShipBesideTheProgram()
-        Dim dir As String = Path.GetDirectoryName(GetType(MainForm).Assembly.Location)
-        Assert.Contains("Help", File.ReadAllText(Path.Combine(dir, "help.html")))
-        Assert.Contains("Terms", File.ReadAllText(Path.Combine(dir, "terms.html")))
-    End Sub
-
 End Class

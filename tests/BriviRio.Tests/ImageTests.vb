@@ -13,7 +13,7 @@ Public Class ImageTests
         photos.LoadGui()
         With BriviRio.My.MyProject.Forms.MainForm
             Assert.Equal("Change", .Add4.Text)
-            Assert.True(.Remove4.Enabled, "remove")
+            Assert.True(ChildRecordTests.SetVisible(.Remove4), "remove")
             Assert.True(.image4Set, "set")
             Assert.True(File.Exists(.image4File))
             Assert.False(.image3Set)
@@ -21,7 +21,7 @@ Public Class ImageTests
         photos.ClearGui()
         With BriviRio.My.MyProject.Forms.MainForm
             Assert.Equal("Add Photo", .Add4.Text)
-            Assert.False(.Remove4.Enabled)
+            Assert.False(ChildRecordTests.SetVisible(.Remove4))
             Assert.False(.image4Set)
             Assert.Equal(String.Empty, .image4File)
         End With
