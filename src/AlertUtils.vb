@@ -95,6 +95,7 @@ Friend Class AlertUtils
         Dim flashFound As Boolean = False
         Dim driveAvail As Boolean = False
         Dim driveCount As Integer = 0
+        Dim availDrive As DriveInfo = Nothing
         For Each drive As DriveInfo In My.Computer.FileSystem.Drives
             With drive
                 If drive.IsReady Then
@@ -105,36 +106,39 @@ Friend Class AlertUtils
                             If flashFound = False Then
                                 driveCount = driveCount + 1
                                 driveAvail = True
+                                availDrive = drive
                             End If
                         End If
                     End If
                 End If
-                ' Once a drive labelled GALROVIO has been seen, every later pass asks about the
-                ' drive of that pass. Cancelling moves on to the next drive instead of returning.
+                ' Once a drive labelled GALROVIO has been seen, the user is asked about that
+                ' drive. Cancelling ends the search with Nothing.
                 If flashFound Then
                     If MessageBox.Show("Drive " & drive.Name & " will have all of its contents deleted.  Proceed?", Constants.C_APP_WARNING, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
                         driveLetter = drive.RootDirectory.FullName
                         Return driveLetter
                     Else
                         MessageBox.Show("Action Cancelled")
-                    End If
-                ElseIf driveAvail Then
-                    ' A second unlabelled removable drive, counted before any labelled one, ends
-                    ' the search with Nothing.
-                    If driveCount > 1 Then
-                        ValidationUtils.WarnBox("More than one drive available - Please remove all but the drive being updated.")
                         Return Nothing
-                    Else
-                        If MessageBox.Show("Drive " & drive.Name & " will have all of its contents deleted.  Proceed?", Constants.C_APP_WARNING, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
-                            driveLetter = drive.RootDirectory.FullName
-                            Return driveLetter
-                        Else
-                            MessageBox.Show("Action Cancelled")
-                        End If
                     End If
                 End If
             End With
         Next drive
+        If driveAvail Then
+            ' A second unlabelled removable drive, with no labelled one found, ends
+            ' the search with Nothing.
+            If driveCount > 1 Then
+                ValidationUtils.WarnBox("More than one drive available - Please remove all but the drive being updated.")
+                Return Nothing
+            Else
+                If MessageBox.Show("Drive " & availDrive.Name & " will have all of its contents deleted.  Proceed?", Constants.C_APP_WARNING, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
+                    driveLetter = availDrive.RootDirectory.FullName
+                    Return driveLetter
+                Else
+                    MessageBox.Show("Action Cancelled")
+                End If
+            End If
+        End If
         ' Nothing means no drive was chosen: none qualified, or every prompt was cancelled.
         Return Nothing
     End Function
