@@ -28,22 +28,27 @@ Public Class ChildInfoFingerprints
     Public Sub LoadGui()
 
         With MainForm
-            ' The boxes get the same Image objects these fields point to. Disposing a box image in
-            ' ClearGui therefore also leaves the matching field pointing at a disposed image.
-            .RightThumb.BackgroundImage = rfinger1
-            .RightIndex.BackgroundImage = rfinger2
-            .RightMiddle.BackgroundImage = rfinger3
-            .RightRing.BackgroundImage = rfinger4
-            .RightLittle.BackgroundImage = rfinger5
-            .LeftThumb.BackgroundImage = lfinger1
-            .LeftIndex.BackgroundImage = lfinger2
-            .LeftMiddle.BackgroundImage = lfinger3
-            .LeftRing.BackgroundImage = lfinger4
-            .LeftLittle.BackgroundImage = lfinger5
+            ' The boxes get copies of the Image objects these fields point to. Disposing a box image in
+            ' ClearGui therefore leaves the matching field intact.
+            .RightThumb.BackgroundImage = CopyImage(rfinger1)
+            .RightIndex.BackgroundImage = CopyImage(rfinger2)
+            .RightMiddle.BackgroundImage = CopyImage(rfinger3)
+            .RightRing.BackgroundImage = CopyImage(rfinger4)
+            .RightLittle.BackgroundImage = CopyImage(rfinger5)
+            .LeftThumb.BackgroundImage = CopyImage(lfinger1)
+            .LeftIndex.BackgroundImage = CopyImage(lfinger2)
+            .LeftMiddle.BackgroundImage = CopyImage(lfinger3)
+            .LeftRing.BackgroundImage = CopyImage(lfinger4)
+            .LeftLittle.BackgroundImage = CopyImage(lfinger5)
 
         End With
 
     End Sub
+
+    Private Shared Function CopyImage(ByVal img As System.Drawing.Image) As System.Drawing.Image
+        If img Is Nothing Then Return Nothing
+        Return CType(img.Clone(), System.Drawing.Image)
+    End Function
 
     Public Sub ClearGui()
         With MainForm
