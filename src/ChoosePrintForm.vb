@@ -111,7 +111,7 @@ Public Class ChoosePrintForm
 
     ''' <summary>
     ''' This restores the option stored in MainForm.PrintFlyer from the last choice. Any value not
-    ''' listed below, including C_PRINT_DOCS, preselects the emergency report.
+    ''' listed below preselects the emergency report.
     ''' </summary>
     Private Sub ChoosePrintForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -191,6 +191,19 @@ Public Class ChoosePrintForm
             TextDetails.Enabled = False
             RadioAuthorization.Checked = False
             RadioChildCare.Checked = True
+
+        ElseIf MainForm.PrintFlyer = C_PRINT_DOCS Then
+            RadioEmergency.Checked = False
+            RadioFlyer.Checked = False
+            RadioMedical.Checked = False
+            RadioSchool.Checked = False
+            RadioNanny.Checked = False
+            TextTitle.Enabled = False
+            TextSubtitle.Enabled = False
+            TextDetails.Enabled = False
+            RadioAuthorization.Checked = False
+            RadioChildCare.Checked = False
+            RadioDocuments.Checked = True
 
         Else 'Print Emergency Preparedness Card 
 

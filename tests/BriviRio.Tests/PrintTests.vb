@@ -56,6 +56,12 @@ Public Class PrintTests
 
     <Fact>
     Public Sub DocumentsPageTablesEachDocumentAndTheEmptyVideoList()
+        ' The chooser opens on the option chosen last.
+        F.PrintFlyer = C_PRINT_DOCS
+        Dim chooser As New ChoosePrintForm()
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(chooser, {EventArgs.Empty})
+        Assert.True(chooser.RadioDocuments.Checked)
+
         F.DocumentsTabFileList.Items.Clear()
         F.DocumentsTabFileList.Items.Add(New ListViewItem({"report.pdf", "12 KB", "PDF", "Report Card", "01/02/2026"}))
         F.VideosTabFileList.Items.Clear()
