@@ -66,19 +66,23 @@ Public Class ChooseSave
     End Sub
 
     ''' <summary>
-    ''' Boxes are only checked here, never cleared, so CheckBox1 and CheckBox2, checked in the
-    ''' designer, stay checked even when FlashOption1 or FlashOption2 is False.
+    ''' Boxes are checked from the flash options; CheckBox1 and CheckBox2, checked in the
+    ''' designer, are cleared when FlashOption1 or FlashOption2 is False.
     ''' </summary>
     Private Sub ChooseSave_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Determine each check value
         If MainForm.FlashOption1 = True Then
 
             Me.CheckBox1.Checked = True
+        Else
+            Me.CheckBox1.Checked = False
         End If
 
         If MainForm.FlashOption2 = True Then
 
             Me.CheckBox2.Checked = True
+        Else
+            Me.CheckBox2.Checked = False
         End If
 
         If MainForm.FlashOption3 = True Then

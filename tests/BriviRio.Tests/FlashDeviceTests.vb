@@ -55,6 +55,13 @@ Public Class FlashDeviceTests
         Assert.Equal("second", File.ReadAllText(Path.Combine(dest, "child.eft")))
         Assert.Equal("doc2", File.ReadAllText(Path.Combine(dest, "documents", "a.enc.txt")))
         Assert.Equal("video", File.ReadAllText(Path.Combine(dest, "videos", "v.avi")))
+
+        ' Options the user turned off stay off when the options are asked again.
+        BriviRio.My.MyProject.Forms.MainForm.FlashOption1 = False
+        BriviRio.My.MyProject.Forms.MainForm.FlashOption2 = False
+        Dim chooser As New ChooseSave()
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(chooser, {EventArgs.Empty})
+        Assert.False(chooser.CheckBox1.Checked Or chooser.CheckBox2.Checked)
     End Sub
 
     <Fact>
