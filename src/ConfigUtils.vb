@@ -25,9 +25,9 @@ Public Class ConfigUtils
 
         Try
             ' The key goes straight into the XPath text, so it must not contain a single quote.
-            ' The leading // matches an add element anywhere in the document, and the first match
+            ' Only add elements directly under appSettings match, and the first match
             ' wins.
-            Dim addElement As System.Xml.XmlElement = appSettingsNode.SelectSingleNode(String.Format("//add[@key='{0}']", key))
+            Dim addElement As System.Xml.XmlElement = appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
 
 
             If Not addElement Is Nothing Then
@@ -56,7 +56,7 @@ Public Class ConfigUtils
 
             ' An unknown key is appended at the end of appSettings. Each call saves the whole
             ' file.
-            Dim addElement As System.Xml.XmlElement = appSettingsNode.SelectSingleNode(String.Format("//add[@key='{0}']", key))
+            Dim addElement As System.Xml.XmlElement = appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
 
             If Not addElement Is Nothing Then
                 addElement.SetAttribute("value", value)
@@ -86,7 +86,7 @@ Public Class ConfigUtils
 
             ' The handler below reports a NullReferenceException as a key that does not exist. A
             ' missing appSettings section still throws InvalidOperationException.
-            appSettingsNode.RemoveChild(appSettingsNode.SelectSingleNode(String.Format("//add[@key='{0}']", key)))
+            appSettingsNode.RemoveChild(appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key)))
             aDocument.Save(GetConfigFilePath())
 
         Catch e As System.NullReferenceException
@@ -103,7 +103,7 @@ Public Class ConfigUtils
             ' during Load.
             doc.XmlResolver = Nothing
 
-            ' An empty file, as created below, fails here with an XmlException, which is not
+            ' An empty or malformed file fails here with an XmlException, which is not
             ' caught.
             doc.Load(GetConfigFilePath())
 
@@ -121,19 +121,22 @@ Public Class ConfigUtils
 
         'If the file does not exist in the isoFilePath we copy an
         'existing configuration file from the Application path. If nothing exists in the application
-        'path then we create an empty configuration file.
+        'path then we create a minimal configuration file.
         If Not IO.File.Exists(isoFilePath) Then
             ' The file beside the executing assembly seeds the per-user copy once. Later edits
             ' reach only the copy.
             Dim installPath As String = Reflection.Assembly.GetExecutingAssembly.Location & ".config"
 
-            'If no existing file exists to copy then we create a new empty configuration file.
+            'If no existing file exists to copy then we create a new minimal configuration file.
             If IO.File.Exists(installPath) Then
                 'Copy the Existing file to the Isolated path.
                 IO.File.Copy(installPath, isoFilePath, False)
             Else
-                'Create an empty config file in the Isolated Storage Path
+                'Create a minimal config file with an empty appSettings section in the Isolated Storage Path
                 Dim fs As New IO.FileStream(isoFilePath, IO.FileMode.Create)
+                Dim writer As New IO.StreamWriter(fs)
+                writer.Write("<?xml version=""1.0"" encoding=""utf-8""?><configuration><appSettings /></configuration>")
+                writer.Close()
                 fs.Close()
             End If
         End If
