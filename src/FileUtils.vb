@@ -397,12 +397,14 @@ Module FileUtils
 
         bw = New BinaryWriter(File.OpenWrite(SaveAsFileName))
 
-        For i = 0 To RecordList.Count - 1
-            Dim CurrentRecord As Record = DirectCast(RecordList(i), Record)
-            bw.Write(CurrentRecord.RecordBytes)
-        Next i
-
-        bw.Close()
+        Try
+            For i = 0 To RecordList.Count - 1
+                Dim CurrentRecord As Record = DirectCast(RecordList(i), Record)
+                bw.Write(CurrentRecord.RecordBytes)
+            Next i
+        Finally
+            bw.Close()
+        End Try
 
     End Sub
 
@@ -1583,11 +1585,13 @@ Module FileUtils
                 Dim ImageFileName As String = ImageFolder & "Type" & ThisRecord.RecordType.ToString() & "_" & RecIDC & ".jpg"
                 Dim bw As New BinaryWriter(File.OpenWrite(ImageFileName))
 
-                For i = BinImageStartIndex To StartIndex + RecordLength - 2
-                    bw.Write(EFTBytes(i))
-                Next i
-
-                bw.Close()
+                Try
+                    For i = BinImageStartIndex To StartIndex + RecordLength - 2
+                        bw.Write(EFTBytes(i))
+                    Next i
+                Finally
+                    bw.Close()
+                End Try
 
                 ThisRecord.ImageFileName = ImageFileName
             End If
@@ -1634,11 +1638,13 @@ Module FileUtils
 
                 Dim FingerImageFileNameWSQ As String = ImageFolder & "Type" & ThisRecord.RecordType.ToString() & "_" & RecIDC & ".wsq"
                 Dim bw2 As New BinaryWriter(File.OpenWrite(FingerImageFileNameWSQ))
-                For i = BinImageStartIndex To StartIndex + RecordLength - 1
-                    bw2.Write(EFTBytes(i))
-                Next i
-
-                bw2.Close()
+                Try
+                    For i = BinImageStartIndex To StartIndex + RecordLength - 1
+                        bw2.Write(EFTBytes(i))
+                    Next i
+                Finally
+                    bw2.Close()
+                End Try
 
                 Dim FingerImageFileNameTIF As String = ImageFolder & "Type" & ThisRecord.RecordType.ToString() & "_" & RecIDC & ".tif"
 
@@ -1669,9 +1675,11 @@ Module FileUtils
                         tifImage.Dispose()
                         System.IO.File.Delete(FingerImageFileNameTIF)
                         System.IO.File.Delete(FingerImageFileNameWSQ)
+                        ThisRecord.ImageFileName = FingerImageFileNameJPG
+                    Else
+                        ps.Kill()
                     End If
 
-                    ThisRecord.ImageFileName = FingerImageFileNameJPG
                 Catch ex As Exception
                     log("An error occurred while decoding fingerprint WSQ files: ", ex)
                 End Try
@@ -1755,11 +1763,13 @@ Module FileUtils
 
                 Dim FingerImageFileNameWSQ As String = ImageFolder & "Type" & ThisRecord.RecordType.ToString() & "_" & RecIDC & ".wsq"
                 Dim bw2 As New BinaryWriter(File.OpenWrite(FingerImageFileNameWSQ))
-                For i = BinImageStartIndex To StartIndex + RecordLength - 1
-                    bw2.Write(TargetBytes(i))
-                Next i
-
-                bw2.Close()
+                Try
+                    For i = BinImageStartIndex To StartIndex + RecordLength - 1
+                        bw2.Write(TargetBytes(i))
+                    Next i
+                Finally
+                    bw2.Close()
+                End Try
 
                 Dim FingerImageFileNameTIF As String = ImageFolder & "Type" & ThisRecord.RecordType.ToString() & "_" & RecIDC & ".tif"
 
@@ -1790,9 +1800,11 @@ Module FileUtils
                         tifImage.Dispose()
                         System.IO.File.Delete(FingerImageFileNameTIF)
                         System.IO.File.Delete(FingerImageFileNameWSQ)
+                        ThisRecord.ImageFileName = FingerImageFileNameJPG
+                    Else
+                        ps.Kill()
                     End If
 
-                    ThisRecord.ImageFileName = FingerImageFileNameJPG
                 Catch ex As Exception
                     log("An error occurred while decoding fingerprint WSQ files: ", ex)
                 End Try
