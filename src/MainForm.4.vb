@@ -204,11 +204,13 @@ Partial Public Class MainForm
     'serves as the main logic for this action.
     Private Sub OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, ToolStripButton2.Click, Button4.Click, Button4_new.Click, ToolStripMenuItem2.Click
         ' The prompt appears only when a file is open and has not been saved since its last
-        ' change. Both Yes and No then close the current record; Cancel keeps it.
+        ' change. No, or Yes followed by a successful save, then closes the current record;
+        ' Cancel or a failed save keeps it.
         If (IsEftFileOpen = True And Not IsEFTRecentlySaved) Then
             Dim r As DialogResult = MessageBox.Show("Would you like to save the current file before opening another file?", "Save Current File", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             If r = DialogResult.Yes Then
                 SaveFile_Click(sender, e)
+                If Not isEftRecentlySaved Then Exit Sub
             ElseIf r = DialogResult.Cancel Then
                 Exit Sub
             End If

@@ -13,9 +13,11 @@ Public Class ChildRecordTests
         Directory.CreateDirectory(Dir)
     End Sub
 
+    Private Shared Reply As DialogResult = DialogResult.No
+
     ''' <summary>
     ''' Runs action while a timer answers each modal window: a file dialog gets the next of files
-    ''' ("" cancels it), a message box is closed and its text kept in the list returned.
+    ''' ("" cancels it), a message box is answered Reply and its text kept in the list returned.
     ''' </summary>
     Private Shared Function Answer(ByVal action As Action, ByVal ParamArray files() As String) As List(Of String)
         Dim said As New List(Of String)
@@ -36,7 +38,7 @@ Public Class ChildRecordTests
                                    Else
                                        Dim text = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        said.Add(If(text Is Nothing, frm.Text, CStr(text.GetValue(frm))))
-                                       frm.DialogResult = DialogResult.No
+                                       frm.DialogResult = Reply
                                    End If
                                Next
                            End Sub
@@ -146,6 +148,13 @@ Public Class ChildRecordTests
         Dim said = Answer(Sub() f.SaveToolStripMenuItem.PerformClick(), target)
         Assert.Contains(said, Function(m) m.Contains("First Name"))
         Assert.False(IO.File.Exists(target))
+
+        ' Asked to save before opening another file, Yes with a save that fails keeps the record.
+        Reply = DialogResult.Yes
+        said = Answer(Sub() f.OpenToolStripMenuItem.PerformClick())
+        Reply = DialogResult.No
+        Assert.Contains(said, Function(m) m.Contains("First Name"))
+        Assert.Equal("Berg", f.LastName.Text)
         f.ClosedEftApplicationState()
     End Sub
 
