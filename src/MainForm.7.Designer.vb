@@ -248,7 +248,7 @@ Partial Class MainForm
         'CloseToolStripMenuItem
         '
         Me.CloseToolStripMenuItem.Name = "CloseToolStripMenuItem"
-        Me.CloseToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.E), System.Windows.Forms.Keys)
+        Me.CloseToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.CloseToolStripMenuItem.ShowShortcutKeys = False
         Me.CloseToolStripMenuItem.Size = New System.Drawing.Size(111, 22)
         Me.CloseToolStripMenuItem.Text = "Clos&e"
@@ -264,7 +264,7 @@ Partial Class MainForm
         'SaveAsToolStripMenuItem
         '
         Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
-        Me.SaveAsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.SaveAsToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.SaveAsToolStripMenuItem.ShowShortcutKeys = False
         Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(111, 22)
         Me.SaveAsToolStripMenuItem.Text = "Save &As"
@@ -391,7 +391,7 @@ Partial Class MainForm
         'AboutTheLifePrintsApplicationToolStripMenuItem
         '
         Me.AboutTheLifePrintsApplicationToolStripMenuItem.Name = "AboutTheLifePrintsApplicationToolStripMenuItem"
-        Me.AboutTheLifePrintsApplicationToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.AboutTheLifePrintsApplicationToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.AboutTheLifePrintsApplicationToolStripMenuItem.ShowShortcutKeys = False
         Me.AboutTheLifePrintsApplicationToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
         Me.AboutTheLifePrintsApplicationToolStripMenuItem.Text = "About the Life-Prints Application"

@@ -215,6 +215,12 @@ Public Class ChildRecordTests
         f.CutToolStripMenuItem.PerformClick()
         Assert.Equal("", physician.Text)
         Assert.Equal("Dr Lund", Clipboard.GetText())
+
+        ' Alt+E, the Edit menu's key, leaves the record open.
+        f.LastName.Text = "Berg"
+        Dim altE As Message = Message.Create(f.LastName.Handle, &H104, CType(Keys.E, IntPtr), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {altE, Keys.Alt Or Keys.E})
+        Assert.Equal("Berg", f.LastName.Text)
         f.ClosedEftApplicationState()
     End Sub
 
