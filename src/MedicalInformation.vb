@@ -5,8 +5,8 @@
 ''' </summary>
 Public Class MedicalInformation
     ''' <summary>
-    ''' There is one dataset per instance, reused by every Load and Save; nothing in this class
-    ''' empties it.
+    ''' There is one dataset per instance, reused by every Load and Save; Load empties it before
+    ''' reading a file.
     ''' </summary>
     Private m_PatientSurvey As PatientSurvey
     Private m_CurrentHealthInformationControl As CurrentHealthInformationControl
@@ -269,6 +269,7 @@ Public Class MedicalInformation
         m_CurrentHealthInformationControl.AddOtherPhone2 = argPatientHealthRow.AddOtherPhone2
         m_CurrentHealthInformationControl.AddOtherPhone3 = argPatientHealthRow.AddOtherPhone3
         m_CurrentHealthInformationControl.AddOtherPhone4 = argPatientHealthRow.AddOtherPhone4
+        Return True
     End Function
 
     ''' <summary>
@@ -1137,9 +1138,8 @@ Public Class MedicalInformation
     Public Function Load(ByVal argFilename As String) As Boolean
         Try
             ' ReadXml adds the file's rows to the tables m_PatientSurvey already holds and does
-            ' not empty them first. After an earlier Load or Save, index 0 can therefore still be
-            ' the older row rather than one from this file, unless the tables' keys cause rows to
-            ' merge.
+            ' not empty them, so the tables are emptied first and index 0 is a row from this file.
+            m_PatientSurvey.Clear()
             m_PatientSurvey.ReadXml(argFilename)
             ' All four rows are fetched before any control is touched. If any of these tables is
             ' empty, indexing (0) throws and the Catch returns False, and the controls keep what
