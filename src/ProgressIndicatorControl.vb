@@ -170,8 +170,8 @@ Public Class ProgressIndicatorControl
                 Exit Select
 
             Case IProgressIndicator.EnumProgressDirection.Decreasing
-                ' The lower turn point is tested against zero, whatever Min is.
-                If Me.PercentComplete <= 0 Then
+                ' The lower turn point is tested against Min.
+                If Me.PercentComplete <= Min Then
                     If Me.Oscillate = True Then
                         Me.ToggleDirection()
                         Me.PercentComplete = Min
@@ -234,7 +234,7 @@ Public Class ProgressIndicatorControl
         ' Don't divide by zero
         If argCount > 0 Then
             ' Set the stepcount to be a fraction of the whole progress bar.
-            Me.StepBy = (Max - Min) / argCount
+            Me.StepBy = Math.Max(1, CInt((Max - Min) / argCount))
         End If
 
 
