@@ -501,7 +501,7 @@ Class WebUtils
     End Function
 
     Public Shared Sub LaunchWebBrowser(ByVal argURL As String)
-        Dim regKey As Microsoft.Win32.RegistryKey
+        Dim regKey As Microsoft.Win32.RegistryKey = Nothing
         Dim browserPath As String
         Dim startInfo As ProcessStartInfo
         Try
@@ -516,6 +516,10 @@ Class WebUtils
             ' The fallback lets the shell open the URL with its default handler.
             startInfo = New ProcessStartInfo(argURL)
             Process.Start(startInfo)
+        Finally
+            If regKey IsNot Nothing Then
+                regKey.Close()
+            End If
         End Try
     End Sub
 
