@@ -19,6 +19,7 @@ Public Class ZipUtils
         Dim Crc As New ICSharpCode.SharpZipLib.Checksum.Crc32()
         Dim OutPut As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.Create(ZipFileNameToCreate))
         OutPut.SetLevel(6)   '0-9, 9 being highest compression level
+        Try
 
         For Index = 0 To UBound(FilesToZip)
             FilenameToZip = FilesToZip(Index)
@@ -50,7 +51,9 @@ Public Class ZipUtils
 
         ' Finish writes the central directory; without it the archive cannot be read.
         OutPut.Finish()
-        OutPut.Close()
+        Finally
+            OutPut.Close()
+        End Try
     End Sub
 
     Public Shared Sub CreateSelfExtractingZip(ByVal argSelfExtractingZipFileName As String, ByVal argFilenames() As String, Optional ByVal argPassword As String = "")
