@@ -1221,7 +1221,6 @@ Module FileUtils
     Sub ChangeType10RecordImage(ByVal ImageName As String, ByVal CustomType As String)
         Dim TargetRecord As Record = DirectCast(FindImage10RecordByCustomTypeAndIndex(CustomType), Record)
         TargetRecord.ImageFileName = ImageName
-        'issue#32
         Dim HorizontalImageSize As String = "320"
         Dim VerticalImageSize As String = "240"
         Dim HorizontalImageResolution As String = "300"
@@ -1267,7 +1266,6 @@ Module FileUtils
         Dim NewIDC As String = GetNextAvailableIDCNumber()
 
 
-        'issue#32 
         Dim HorizontalImageSize As String = "320"
         Dim VerticalImageSize As String = "240"
         Dim HorizontalImageResolution As String = "300"

@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' </summary>
 Public Class ChildRecordTests
 
-    Private Shared ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "issue6-" & Guid.NewGuid().ToString("N"))
+    Private Shared ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "records-" & Guid.NewGuid().ToString("N"))
 
     Shared Sub New()
         Directory.CreateDirectory(Dir)
