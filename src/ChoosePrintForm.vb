@@ -89,7 +89,7 @@ Public Class ChoosePrintForm
     ''' This runs on both checking and unchecking, so the flyer fields are enabled only while the
     ''' flyer option is selected.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioFlyer.CheckedChanged
+    Private Sub RadioFlyer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioFlyer.CheckedChanged
         If Not (RadioFlyer.Checked) Then
 
             TextTitle.Enabled = False
@@ -105,7 +105,7 @@ Public Class ChoosePrintForm
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioEmergency.CheckedChanged
+    Private Sub RadioEmergency_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioEmergency.CheckedChanged
 
     End Sub
 
