@@ -1,4 +1,0 @@
-Partial Class PatientHealthInformationControl
-    Inherits System.Windows.Forms.UserControl
-
-End Class
